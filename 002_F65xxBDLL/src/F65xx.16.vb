@@ -52,6 +52,18 @@ Public Structure LutEntry
     Public chPwd As Byte
 End Structure
 
+''' <summary>
+''' The chip ID register values that identify one device type
+''' </summary>
+Public Structure DeviceOptions
+    Public MASK_VER As UShort
+    Public CHIP_ID As UShort
+    Public TX_RX_TRX As UShort
+    Public NUM_CHANNELS As UShort
+    Public FREQ_BAND As UShort
+    Public DEVICE_TYPE As F65XX_DEVICE
+End Structure
+
 #End Region
 
 Partial Public Class F65xx

@@ -3,17 +3,6 @@ Imports System.ComponentModel
 Partial Public Class F65xx
     Implements INotifyPropertyChanged
 
-    Public ReadOnly Property MASK_VER As UInt16
-    Public ReadOnly Property CHIP_ID As UInt16
-    Public ReadOnly Property FREQ_BAND As UInt16
-    Public ReadOnly Property TX_RX_TRX As UInt16
-    Public ReadOnly Property NUM_CHANNELS As UInt16
-    Private Property TRIGGER_GPIO_BIT_NUMBER As Byte
-    Private Property RESET_GPIO_BIT_NUMBER As Byte
-    Public Property IsOpen As Boolean
-    Public ReadOnly Property DEFAULT_FT_MPSSE_LEV_SHIFT_HIGH_BUS_IDLE_VALUE As Byte
-    Public ReadOnly Property DEFAULT_FT_MPSSE_LEV_SHIFT_HIGH_BUS_IDLE_DIR As Byte
-    Private Property RESET_IDLE_STATE As Boolean
     ''' <summary>
     ''' Builds a new array on every read, so callers may change the result without affecting later
     ''' reads.
@@ -41,107 +30,11 @@ Partial Public Class F65xx
     End Property
 
     Public ReadOnly Property RegPropertyNames As List(Of String)
+        Get
+            Return _RegPropertyNames
+        End Get
+    End Property
 
-    Private ReadOnly Property REG_ADC_CTRL_ADDR As Byte
-    Private ReadOnly Property REG_ADC_TEST_ADDR As Byte
-    Private ReadOnly Property REG_CHIP_ID_VER_ADDR As Byte
-    Private ReadOnly Property REG_CH_BIAS_1_ADDR As Byte
-    Private ReadOnly Property REG_CH_BIAS_2_ADDR As Byte
-    Private ReadOnly Property REG_CH_BIAS_3_ADDR As Byte
-    Private ReadOnly Property REG_CH_BIAS_4_ADDR As Byte
-    Private ReadOnly Property REG_CH_BIAS_5_ADDR As Byte
-    Private ReadOnly Property REG_CH_BIAS_6_ADDR As Byte
-    Private ReadOnly Property REG_CH_BIAS_7_ADDR As Byte
-    Private ReadOnly Property REG_CH_BIAS_8_ADDR As Byte
-    Private ReadOnly Property REG_CH_CTRL_1_ADDR As Byte
-    Private ReadOnly Property REG_CH_CTRL_2_ADDR As Byte
-    Private ReadOnly Property REG_CH_CTRL_3_ADDR As Byte
-    Private ReadOnly Property REG_CH_CTRL_4_ADDR As Byte
-    Private ReadOnly Property REG_CH_CTRL_5_ADDR As Byte
-    Private ReadOnly Property REG_CH_CTRL_6_ADDR As Byte
-    Private ReadOnly Property REG_CH_CTRL_7_ADDR As Byte
-    Private ReadOnly Property REG_CH_CTRL_8_ADDR As Byte
-    Private ReadOnly Property REG_CH_DATA_1_ADDR As Byte
-    Private ReadOnly Property REG_CH_DATA_2_ADDR As Byte
-    Private ReadOnly Property REG_CH_DATA_3_ADDR As Byte
-    Private ReadOnly Property REG_CH_DATA_4_ADDR As Byte
-    Private ReadOnly Property REG_CH_DATA_5_ADDR As Byte
-    Private ReadOnly Property REG_CH_DATA_6_ADDR As Byte
-    Private ReadOnly Property REG_CH_DATA_7_ADDR As Byte
-    Private ReadOnly Property REG_CH_DATA_8_ADDR As Byte
-    Private ReadOnly Property REG_CH_MISC_CTRL_1_ADDR As Byte
-    Private ReadOnly Property REG_CH_MISC_CTRL_2_ADDR As Byte
-    Private ReadOnly Property REG_CH_MISC_CTRL_3_ADDR As Byte
-    Private ReadOnly Property REG_CH_MISC_CTRL_4_ADDR As Byte
-    Private ReadOnly Property REG_CH_MISC_CTRL_5_ADDR As Byte
-    Private ReadOnly Property REG_CH_MISC_CTRL_6_ADDR As Byte
-    Private ReadOnly Property REG_CH_MISC_CTRL_7_ADDR As Byte
-    Private ReadOnly Property REG_CH_MISC_CTRL_8_ADDR As Byte
-    Private ReadOnly Property REG_CH_SET_1_ADDR As Byte
-    Private ReadOnly Property REG_CH_SET_2_ADDR As Byte
-    Private ReadOnly Property REG_CH_SET_3_ADDR As Byte
-    Private ReadOnly Property REG_CH_SET_4_ADDR As Byte
-    Private ReadOnly Property REG_CH_SET_5_ADDR As Byte
-    Private ReadOnly Property REG_CH_SET_6_ADDR As Byte
-    Private ReadOnly Property REG_CH_SET_7_ADDR As Byte
-    Private ReadOnly Property REG_CH_SET_8_ADDR As Byte
-    Private ReadOnly Property REG_CH_SPARE1_1_ADDR As Byte
-    Private ReadOnly Property REG_CH_SPARE1_2_ADDR As Byte
-    Private ReadOnly Property REG_CH_SPARE1_3_ADDR As Byte
-    Private ReadOnly Property REG_CH_SPARE1_4_ADDR As Byte
-    Private ReadOnly Property REG_CH_SPARE1_5_ADDR As Byte
-    Private ReadOnly Property REG_CH_SPARE1_6_ADDR As Byte
-    Private ReadOnly Property REG_CH_SPARE1_7_ADDR As Byte
-    Private ReadOnly Property REG_CH_SPARE1_8_ADDR As Byte
-    Private ReadOnly Property REG_CLK_CTRL_ADDR As Byte
-    Private ReadOnly Property REG_COMM_SPARE_1_ADDR As Byte
-    Private ReadOnly Property REG_COMM_SPARE_2_ADDR As Byte
-    Private ReadOnly Property REG_COMM_SPARE_3_ADDR As Byte
-    Private ReadOnly Property REG_COMM_SPARE_4_ADDR As Byte
-    Private ReadOnly Property REG_COMM_SPARE_5_ADDR As Byte
-    Private ReadOnly Property REG_COMM_SPARE_6_ADDR As Byte
-    Private ReadOnly Property REG_COMM_SPARE_7_ADDR As Byte
-    Private ReadOnly Property REG_COMM_SPARE_8_ADDR As Byte
-    Private ReadOnly Property REG_CRC_RESULT_ADDR As Byte
-    Private ReadOnly Property REG_CTRL_CFG_ADDR As Byte
-    Private ReadOnly Property REG_MO_MEM_ACT_ADDR As Byte
-    Private ReadOnly Property REG_PCM_CTRL_ADDR As Byte
-    Private ReadOnly Property REG_PCM_DATA_1_ADDR As Byte
-    Private ReadOnly Property REG_PCM_DATA_2_ADDR As Byte
-    Private ReadOnly Property REG_PCM_DATA_3_ADDR As Byte
-    Private ReadOnly Property REG_PDET_CTRL_1_ADDR As Byte
-    Private ReadOnly Property REG_PDET_CTRL_2_ADDR As Byte
-    Private ReadOnly Property REG_PDET_CTRL_3_ADDR As Byte
-    Private ReadOnly Property REG_PDET_CTRL_4_ADDR As Byte
-    Private ReadOnly Property REG_PDET_CTRL_5_ADDR As Byte
-    Private ReadOnly Property REG_PDET_CTRL_6_ADDR As Byte
-    Private ReadOnly Property REG_PDET_CTRL_7_ADDR As Byte
-    Private ReadOnly Property REG_PDET_CTRL_8_ADDR As Byte
-    Private ReadOnly Property REG_PTAT_BIAS_CFG_ADDR As Byte
-    Private ReadOnly Property REG_SCRATCH_ADDR As Byte
-    Private ReadOnly Property REG_TEMP_DATA_ADDR As Byte
-    Private ReadOnly Property REG_TEST_CTRL_ADDR As Byte
-    Private ReadOnly Property REG_TEST_MUX_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_1_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_10_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_11_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_12_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_13_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_14_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_15_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_16_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_2_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_3_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_4_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_5_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_6_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_7_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_8_ADDR As Byte
-    Private ReadOnly Property REG_TMUX_DATA_9_ADDR As Byte
-    Public Property READBACK_EVERY_WRITE As Boolean
-
-    Public Property chipAddress As Byte
-    Public Property chipSelect As FtdiMpsseSpi.ChipSelect
 
     ''' <summary>
     ''' Replaces DEVICES with a new six-entry table each time it is called. Any earlier table is

@@ -6,8 +6,8 @@ Imports F65xxB_DLL.FtdiMpsseSpi
 Imports F65xxB_DLL.MpsseSpiBoardConfigData
 Imports F65xxB_DLL.FTD2XX.FTDI
 Imports F65xxB_DLL.FTD2XX
-Imports IDTftdi
-Imports IDTftdi.FtdiConverters
+Imports F65xxB_DLL.IDTftdi
+Imports F65xxB_DLL.IDTftdi.FtdiConverters
 Imports System.IO
 Imports System.Threading
 Partial Public Class F65xx
@@ -44,7 +44,6 @@ Partial Public Class F65xx
     ' Unique Identifier
     Private idValue As Guid = Guid.NewGuid()
 
-    Public Property meType() As F65XX_DEVICE = Nothing
 
     ''' <summary>
     ''' These are bit numbers, not masks. As masks, bit 2 is &amp;H04 and bit 0 is &amp;H01. Both
@@ -67,10 +66,12 @@ Partial Public Class F65xx
     Public IsOpen As Boolean = False
 
     ''' <summary>
-    ''' This is True from construction on, while IsOpen starts False. True alone therefore does not
-    ''' show that a device handle exists.
+    ''' True while the FTDI driver answers, whether or not a board is open.
     ''' </summary>
-    Public HasValidDriverHandle As Boolean = True
+    Public Function HasValidDriverHandle() As Boolean
+        Dim deviceCount As UInt32 = 0
+        Return New FTDI().GetNumberOfDevices(deviceCount) = FT_STATUS.FT_OK
+    End Function
 
     'Knowledge od RESET state:
     '1=chip is out of Reset
@@ -83,7 +84,7 @@ Partial Public Class F65xx
     Private _RegPropertyNames As New List(Of String) From {"REG_ADC_CTRL_ADDR", "REG_ADC_TEST_ADDR", "REG_CHIP_ID_VER_ADDR", "REG_CH_BIAS_1_ADDR", "REG_CH_BIAS_2_ADDR", "REG_CH_BIAS_3_ADDR", "REG_CH_BIAS_4_ADDR", "REG_CH_BIAS_5_ADDR", "REG_CH_BIAS_6_ADDR", "REG_CH_BIAS_7_ADDR", "REG_CH_BIAS_8_ADDR", "REG_CH_CTRL_1_ADDR", "REG_CH_CTRL_2_ADDR", "REG_CH_CTRL_3_ADDR", "REG_CH_CTRL_4_ADDR", "REG_CH_CTRL_5_ADDR", "REG_CH_CTRL_6_ADDR", "REG_CH_CTRL_7_ADDR", "REG_CH_CTRL_8_ADDR", "REG_CH_DATA_1_ADDR", "REG_CH_DATA_2_ADDR", "REG_CH_DATA_3_ADDR", "REG_CH_DATA_4_ADDR", "REG_CH_DATA_5_ADDR", "REG_CH_DATA_6_ADDR", "REG_CH_DATA_7_ADDR", "REG_CH_DATA_8_ADDR", "REG_CH_MISC_CTRL_1_ADDR", "REG_CH_MISC_CTRL_2_ADDR", "REG_CH_MISC_CTRL_3_ADDR", "REG_CH_MISC_CTRL_4_ADDR", "REG_CH_MISC_CTRL_5_ADDR", "REG_CH_MISC_CTRL_6_ADDR", "REG_CH_MISC_CTRL_7_ADDR", "REG_CH_MISC_CTRL_8_ADDR", "REG_CH_SET_1_ADDR", "REG_CH_SET_2_ADDR", "REG_CH_SET_3_ADDR", "REG_CH_SET_4_ADDR", "REG_CH_SET_5_ADDR", "REG_CH_SET_6_ADDR", "REG_CH_SET_7_ADDR", "REG_CH_SET_8_ADDR", "REG_CH_SPARE1_1_ADDR", "REG_CH_SPARE1_2_ADDR", "REG_CH_SPARE1_3_ADDR", "REG_CH_SPARE1_4_ADDR", "REG_CH_SPARE1_5_ADDR", "REG_CH_SPARE1_6_ADDR", "REG_CH_SPARE1_7_ADDR", "REG_CH_SPARE1_8_ADDR", "REG_CLK_CTRL_ADDR", "REG_COMM_SPARE_1_ADDR", "REG_COMM_SPARE_2_ADDR", "REG_COMM_SPARE_3_ADDR", "REG_COMM_SPARE_4_ADDR", "REG_COMM_SPARE_5_ADDR", "REG_COMM_SPARE_6_ADDR", "REG_COMM_SPARE_7_ADDR", "REG_COMM_SPARE_8_ADDR", "REG_CRC_RESULT_ADDR", "REG_CTRL_CFG_ADDR", "REG_MO_MEM_ACT_ADDR", "REG_PCM_CTRL_ADDR", "REG_PCM_DATA_1_ADDR", "REG_PCM_DATA_2_ADDR", "REG_PCM_DATA_3_ADDR", "REG_PDET_CTRL_1_ADDR", "REG_PDET_CTRL_2_ADDR", "REG_PDET_CTRL_3_ADDR", "REG_PDET_CTRL_4_ADDR", "REG_PDET_CTRL_5_ADDR", "REG_PDET_CTRL_6_ADDR", "REG_PDET_CTRL_7_ADDR", "REG_PDET_CTRL_8_ADDR", "REG_PTAT_BIAS_CFG_ADDR", "REG_SCRATCH_ADDR", "REG_TEMP_DATA_ADDR", "REG_TEST_CTRL_ADDR", "REG_TEST_MUX_ADDR", "REG_TMUX_DATA_1_ADDR", "REG_TMUX_DATA_10_ADDR", "REG_TMUX_DATA_11_ADDR", "REG_TMUX_DATA_12_ADDR", "REG_TMUX_DATA_13_ADDR", "REG_TMUX_DATA_14_ADDR", "REG_TMUX_DATA_15_ADDR", "REG_TMUX_DATA_16_ADDR", "REG_TMUX_DATA_2_ADDR", "REG_TMUX_DATA_3_ADDR", "REG_TMUX_DATA_4_ADDR", "REG_TMUX_DATA_5_ADDR", "REG_TMUX_DATA_6_ADDR", "REG_TMUX_DATA_7_ADDR", "REG_TMUX_DATA_8_ADDR", "REG_TMUX_DATA_9_ADDR"}
 
     'NOTE: Setting the register address myself because F6537 register values appear to be out of order
-    Private _REG_ADC_CTRL_ADDR As Byte = CByte(6)
+    Public ReadOnly Property REG_ADC_CTRL_ADDR As Byte = CByte(6)
     ''' <summary>
     ''' The register fields below are in alphabetical order, not address order, so an address cannot
     ''' be read from a field's position. _RegPropertyNames keeps the same alphabetical order and
@@ -91,8 +92,8 @@ Partial Public Class F65xx
     ''' added there so the list stays complete. Addresses 0 to 11 each hold one common register with
     ''' no gaps.
     ''' </summary>
-    Private _REG_ADC_TEST_ADDR As Byte = CByte(10)
-    Private _REG_CHIP_ID_VER_ADDR As Byte = CByte(4)
+    Public ReadOnly Property REG_ADC_TEST_ADDR As Byte = CByte(10)
+    Public ReadOnly Property REG_CHIP_ID_VER_ADDR As Byte = CByte(4)
     ''' <summary>
     ''' Each channel's registers sit in a block of 8 addresses starting at 37 + 8*(n-1) for channel
     ''' n. Within the block, BIAS is at +0, CTRL at +1, SET at +2, MISC_CTRL at +3, PDET_CTRL at +4,
@@ -100,111 +101,111 @@ Partial Public Class F65xx
     ''' MISC_CTRL 56, PDET_CTRL 57, SPARE1 58 and COMM_SPARE 60. No register in this map uses offset
     ''' +6 (43, 51, ... 99) or address 36.
     ''' </summary>
-    Private _REG_CH_BIAS_1_ADDR As Byte = CByte(37)
-    Private _REG_CH_BIAS_2_ADDR As Byte = CByte(45)
-    Private _REG_CH_BIAS_3_ADDR As Byte = CByte(53)
-    Private _REG_CH_BIAS_4_ADDR As Byte = CByte(61)
-    Private _REG_CH_BIAS_5_ADDR As Byte = CByte(69)
-    Private _REG_CH_BIAS_6_ADDR As Byte = CByte(77)
-    Private _REG_CH_BIAS_7_ADDR As Byte = CByte(85)
-    Private _REG_CH_BIAS_8_ADDR As Byte = CByte(93)
-    Private _REG_CH_CTRL_1_ADDR As Byte = CByte(38)
-    Private _REG_CH_CTRL_2_ADDR As Byte = CByte(46)
-    Private _REG_CH_CTRL_3_ADDR As Byte = CByte(54)
-    Private _REG_CH_CTRL_4_ADDR As Byte = CByte(62)
-    Private _REG_CH_CTRL_5_ADDR As Byte = CByte(70)
-    Private _REG_CH_CTRL_6_ADDR As Byte = CByte(78)
-    Private _REG_CH_CTRL_7_ADDR As Byte = CByte(86)
-    Private _REG_CH_CTRL_8_ADDR As Byte = CByte(94)
+    Public ReadOnly Property REG_CH_BIAS_1_ADDR As Byte = CByte(37)
+    Public ReadOnly Property REG_CH_BIAS_2_ADDR As Byte = CByte(45)
+    Public ReadOnly Property REG_CH_BIAS_3_ADDR As Byte = CByte(53)
+    Public ReadOnly Property REG_CH_BIAS_4_ADDR As Byte = CByte(61)
+    Public ReadOnly Property REG_CH_BIAS_5_ADDR As Byte = CByte(69)
+    Public ReadOnly Property REG_CH_BIAS_6_ADDR As Byte = CByte(77)
+    Public ReadOnly Property REG_CH_BIAS_7_ADDR As Byte = CByte(85)
+    Public ReadOnly Property REG_CH_BIAS_8_ADDR As Byte = CByte(93)
+    Public ReadOnly Property REG_CH_CTRL_1_ADDR As Byte = CByte(38)
+    Public ReadOnly Property REG_CH_CTRL_2_ADDR As Byte = CByte(46)
+    Public ReadOnly Property REG_CH_CTRL_3_ADDR As Byte = CByte(54)
+    Public ReadOnly Property REG_CH_CTRL_4_ADDR As Byte = CByte(62)
+    Public ReadOnly Property REG_CH_CTRL_5_ADDR As Byte = CByte(70)
+    Public ReadOnly Property REG_CH_CTRL_6_ADDR As Byte = CByte(78)
+    Public ReadOnly Property REG_CH_CTRL_7_ADDR As Byte = CByte(86)
+    Public ReadOnly Property REG_CH_CTRL_8_ADDR As Byte = CByte(94)
     ''' <summary>
     ''' CH_DATA_n is at 11 + n, so channels 1 to 8 take addresses 12 to 19 with no gap.
     ''' </summary>
-    Private _REG_CH_DATA_1_ADDR As Byte = CByte(12)
-    Private _REG_CH_DATA_2_ADDR As Byte = CByte(13)
-    Private _REG_CH_DATA_3_ADDR As Byte = CByte(14)
-    Private _REG_CH_DATA_4_ADDR As Byte = CByte(15)
-    Private _REG_CH_DATA_5_ADDR As Byte = CByte(16)
-    Private _REG_CH_DATA_6_ADDR As Byte = CByte(17)
-    Private _REG_CH_DATA_7_ADDR As Byte = CByte(18)
-    Private _REG_CH_DATA_8_ADDR As Byte = CByte(19)
-    Private _REG_CH_MISC_CTRL_1_ADDR As Byte = CByte(40)
-    Private _REG_CH_MISC_CTRL_2_ADDR As Byte = CByte(48)
-    Private _REG_CH_MISC_CTRL_3_ADDR As Byte = CByte(56)
-    Private _REG_CH_MISC_CTRL_4_ADDR As Byte = CByte(64)
-    Private _REG_CH_MISC_CTRL_5_ADDR As Byte = CByte(72)
-    Private _REG_CH_MISC_CTRL_6_ADDR As Byte = CByte(80)
-    Private _REG_CH_MISC_CTRL_7_ADDR As Byte = CByte(88)
-    Private _REG_CH_MISC_CTRL_8_ADDR As Byte = CByte(96)
-    Private _REG_CH_SET_1_ADDR As Byte = CByte(39)
-    Private _REG_CH_SET_2_ADDR As Byte = CByte(47)
-    Private _REG_CH_SET_3_ADDR As Byte = CByte(55)
-    Private _REG_CH_SET_4_ADDR As Byte = CByte(63)
-    Private _REG_CH_SET_5_ADDR As Byte = CByte(71)
-    Private _REG_CH_SET_6_ADDR As Byte = CByte(79)
-    Private _REG_CH_SET_7_ADDR As Byte = CByte(87)
-    Private _REG_CH_SET_8_ADDR As Byte = CByte(95)
-    Private _REG_CH_SPARE1_1_ADDR As Byte = CByte(42)
-    Private _REG_CH_SPARE1_2_ADDR As Byte = CByte(50)
-    Private _REG_CH_SPARE1_3_ADDR As Byte = CByte(58)
-    Private _REG_CH_SPARE1_4_ADDR As Byte = CByte(66)
-    Private _REG_CH_SPARE1_5_ADDR As Byte = CByte(74)
-    Private _REG_CH_SPARE1_6_ADDR As Byte = CByte(82)
-    Private _REG_CH_SPARE1_7_ADDR As Byte = CByte(90)
-    Private _REG_CH_SPARE1_8_ADDR As Byte = CByte(98)
-    Private _REG_CLK_CTRL_ADDR As Byte = CByte(5)
-    Private _REG_COMM_SPARE_1_ADDR As Byte = CByte(44)
-    Private _REG_COMM_SPARE_2_ADDR As Byte = CByte(52)
-    Private _REG_COMM_SPARE_3_ADDR As Byte = CByte(60)
-    Private _REG_COMM_SPARE_4_ADDR As Byte = CByte(68)
-    Private _REG_COMM_SPARE_5_ADDR As Byte = CByte(76)
-    Private _REG_COMM_SPARE_6_ADDR As Byte = CByte(84)
-    Private _REG_COMM_SPARE_7_ADDR As Byte = CByte(92)
-    Private _REG_COMM_SPARE_8_ADDR As Byte = CByte(100)
-    Private _REG_CRC_RESULT_ADDR As Byte = CByte(8)
-    Private _REG_CTRL_CFG_ADDR As Byte = CByte(0)
-    Private _REG_MO_MEM_ACT_ADDR As Byte = CByte(3)
+    Public ReadOnly Property REG_CH_DATA_1_ADDR As Byte = CByte(12)
+    Public ReadOnly Property REG_CH_DATA_2_ADDR As Byte = CByte(13)
+    Public ReadOnly Property REG_CH_DATA_3_ADDR As Byte = CByte(14)
+    Public ReadOnly Property REG_CH_DATA_4_ADDR As Byte = CByte(15)
+    Public ReadOnly Property REG_CH_DATA_5_ADDR As Byte = CByte(16)
+    Public ReadOnly Property REG_CH_DATA_6_ADDR As Byte = CByte(17)
+    Public ReadOnly Property REG_CH_DATA_7_ADDR As Byte = CByte(18)
+    Public ReadOnly Property REG_CH_DATA_8_ADDR As Byte = CByte(19)
+    Public ReadOnly Property REG_CH_MISC_CTRL_1_ADDR As Byte = CByte(40)
+    Public ReadOnly Property REG_CH_MISC_CTRL_2_ADDR As Byte = CByte(48)
+    Public ReadOnly Property REG_CH_MISC_CTRL_3_ADDR As Byte = CByte(56)
+    Public ReadOnly Property REG_CH_MISC_CTRL_4_ADDR As Byte = CByte(64)
+    Public ReadOnly Property REG_CH_MISC_CTRL_5_ADDR As Byte = CByte(72)
+    Public ReadOnly Property REG_CH_MISC_CTRL_6_ADDR As Byte = CByte(80)
+    Public ReadOnly Property REG_CH_MISC_CTRL_7_ADDR As Byte = CByte(88)
+    Public ReadOnly Property REG_CH_MISC_CTRL_8_ADDR As Byte = CByte(96)
+    Public ReadOnly Property REG_CH_SET_1_ADDR As Byte = CByte(39)
+    Public ReadOnly Property REG_CH_SET_2_ADDR As Byte = CByte(47)
+    Public ReadOnly Property REG_CH_SET_3_ADDR As Byte = CByte(55)
+    Public ReadOnly Property REG_CH_SET_4_ADDR As Byte = CByte(63)
+    Public ReadOnly Property REG_CH_SET_5_ADDR As Byte = CByte(71)
+    Public ReadOnly Property REG_CH_SET_6_ADDR As Byte = CByte(79)
+    Public ReadOnly Property REG_CH_SET_7_ADDR As Byte = CByte(87)
+    Public ReadOnly Property REG_CH_SET_8_ADDR As Byte = CByte(95)
+    Public ReadOnly Property REG_CH_SPARE1_1_ADDR As Byte = CByte(42)
+    Public ReadOnly Property REG_CH_SPARE1_2_ADDR As Byte = CByte(50)
+    Public ReadOnly Property REG_CH_SPARE1_3_ADDR As Byte = CByte(58)
+    Public ReadOnly Property REG_CH_SPARE1_4_ADDR As Byte = CByte(66)
+    Public ReadOnly Property REG_CH_SPARE1_5_ADDR As Byte = CByte(74)
+    Public ReadOnly Property REG_CH_SPARE1_6_ADDR As Byte = CByte(82)
+    Public ReadOnly Property REG_CH_SPARE1_7_ADDR As Byte = CByte(90)
+    Public ReadOnly Property REG_CH_SPARE1_8_ADDR As Byte = CByte(98)
+    Public ReadOnly Property REG_CLK_CTRL_ADDR As Byte = CByte(5)
+    Public ReadOnly Property REG_COMM_SPARE_1_ADDR As Byte = CByte(44)
+    Public ReadOnly Property REG_COMM_SPARE_2_ADDR As Byte = CByte(52)
+    Public ReadOnly Property REG_COMM_SPARE_3_ADDR As Byte = CByte(60)
+    Public ReadOnly Property REG_COMM_SPARE_4_ADDR As Byte = CByte(68)
+    Public ReadOnly Property REG_COMM_SPARE_5_ADDR As Byte = CByte(76)
+    Public ReadOnly Property REG_COMM_SPARE_6_ADDR As Byte = CByte(84)
+    Public ReadOnly Property REG_COMM_SPARE_7_ADDR As Byte = CByte(92)
+    Public ReadOnly Property REG_COMM_SPARE_8_ADDR As Byte = CByte(100)
+    Public ReadOnly Property REG_CRC_RESULT_ADDR As Byte = CByte(8)
+    Public ReadOnly Property REG_CTRL_CFG_ADDR As Byte = CByte(0)
+    Public ReadOnly Property REG_MO_MEM_ACT_ADDR As Byte = CByte(3)
     ''' <summary>
     ''' The PCM registers follow straight after channel 8's COMM_SPARE at 100 and take 101 to 104,
     ''' the highest addresses in the map. Every address is a constant below 256, as CByte requires;
     ''' a constant over 255 would not compile.
     ''' </summary>
-    Private _REG_PCM_CTRL_ADDR As Byte = CByte(101)
-    Private _REG_PCM_DATA_1_ADDR As Byte = CByte(102)
-    Private _REG_PCM_DATA_2_ADDR As Byte = CByte(103)
-    Private _REG_PCM_DATA_3_ADDR As Byte = CByte(104)
-    Private _REG_PDET_CTRL_1_ADDR As Byte = CByte(41)
-    Private _REG_PDET_CTRL_2_ADDR As Byte = CByte(49)
-    Private _REG_PDET_CTRL_3_ADDR As Byte = CByte(57)
-    Private _REG_PDET_CTRL_4_ADDR As Byte = CByte(65)
-    Private _REG_PDET_CTRL_5_ADDR As Byte = CByte(73)
-    Private _REG_PDET_CTRL_6_ADDR As Byte = CByte(81)
-    Private _REG_PDET_CTRL_7_ADDR As Byte = CByte(89)
-    Private _REG_PDET_CTRL_8_ADDR As Byte = CByte(97)
-    Private _REG_PTAT_BIAS_CFG_ADDR As Byte = CByte(1)
-    Private _REG_SCRATCH_ADDR As Byte = CByte(2)
-    Private _REG_TEMP_DATA_ADDR As Byte = CByte(11)
-    Private _REG_TEST_CTRL_ADDR As Byte = CByte(7)
-    Private _REG_TEST_MUX_ADDR As Byte = CByte(9)
+    Public ReadOnly Property REG_PCM_CTRL_ADDR As Byte = CByte(101)
+    Public ReadOnly Property REG_PCM_DATA_1_ADDR As Byte = CByte(102)
+    Public ReadOnly Property REG_PCM_DATA_2_ADDR As Byte = CByte(103)
+    Public ReadOnly Property REG_PCM_DATA_3_ADDR As Byte = CByte(104)
+    Public ReadOnly Property REG_PDET_CTRL_1_ADDR As Byte = CByte(41)
+    Public ReadOnly Property REG_PDET_CTRL_2_ADDR As Byte = CByte(49)
+    Public ReadOnly Property REG_PDET_CTRL_3_ADDR As Byte = CByte(57)
+    Public ReadOnly Property REG_PDET_CTRL_4_ADDR As Byte = CByte(65)
+    Public ReadOnly Property REG_PDET_CTRL_5_ADDR As Byte = CByte(73)
+    Public ReadOnly Property REG_PDET_CTRL_6_ADDR As Byte = CByte(81)
+    Public ReadOnly Property REG_PDET_CTRL_7_ADDR As Byte = CByte(89)
+    Public ReadOnly Property REG_PDET_CTRL_8_ADDR As Byte = CByte(97)
+    Public ReadOnly Property REG_PTAT_BIAS_CFG_ADDR As Byte = CByte(1)
+    Public ReadOnly Property REG_SCRATCH_ADDR As Byte = CByte(2)
+    Public ReadOnly Property REG_TEMP_DATA_ADDR As Byte = CByte(11)
+    Public ReadOnly Property REG_TEST_CTRL_ADDR As Byte = CByte(7)
+    Public ReadOnly Property REG_TEST_MUX_ADDR As Byte = CByte(9)
     ''' <summary>
     ''' TMUX_DATA_n is at 19 + n, giving addresses 20 to 35. Alphabetical order lists 10 to 16
     ''' before 2, but TMUX_DATA_9 is still at 28 and TMUX_DATA_16 at 35.
     ''' </summary>
-    Private _REG_TMUX_DATA_1_ADDR As Byte = CByte(20)
-    Private _REG_TMUX_DATA_10_ADDR As Byte = CByte(29)
-    Private _REG_TMUX_DATA_11_ADDR As Byte = CByte(30)
-    Private _REG_TMUX_DATA_12_ADDR As Byte = CByte(31)
-    Private _REG_TMUX_DATA_13_ADDR As Byte = CByte(32)
-    Private _REG_TMUX_DATA_14_ADDR As Byte = CByte(33)
-    Private _REG_TMUX_DATA_15_ADDR As Byte = CByte(34)
-    Private _REG_TMUX_DATA_16_ADDR As Byte = CByte(35)
-    Private _REG_TMUX_DATA_2_ADDR As Byte = CByte(21)
-    Private _REG_TMUX_DATA_3_ADDR As Byte = CByte(22)
-    Private _REG_TMUX_DATA_4_ADDR As Byte = CByte(23)
-    Private _REG_TMUX_DATA_5_ADDR As Byte = CByte(24)
-    Private _REG_TMUX_DATA_6_ADDR As Byte = CByte(25)
-    Private _REG_TMUX_DATA_7_ADDR As Byte = CByte(26)
-    Private _REG_TMUX_DATA_8_ADDR As Byte = CByte(27)
-    Private _REG_TMUX_DATA_9_ADDR As Byte = CByte(28)
+    Public ReadOnly Property REG_TMUX_DATA_1_ADDR As Byte = CByte(20)
+    Public ReadOnly Property REG_TMUX_DATA_10_ADDR As Byte = CByte(29)
+    Public ReadOnly Property REG_TMUX_DATA_11_ADDR As Byte = CByte(30)
+    Public ReadOnly Property REG_TMUX_DATA_12_ADDR As Byte = CByte(31)
+    Public ReadOnly Property REG_TMUX_DATA_13_ADDR As Byte = CByte(32)
+    Public ReadOnly Property REG_TMUX_DATA_14_ADDR As Byte = CByte(33)
+    Public ReadOnly Property REG_TMUX_DATA_15_ADDR As Byte = CByte(34)
+    Public ReadOnly Property REG_TMUX_DATA_16_ADDR As Byte = CByte(35)
+    Public ReadOnly Property REG_TMUX_DATA_2_ADDR As Byte = CByte(21)
+    Public ReadOnly Property REG_TMUX_DATA_3_ADDR As Byte = CByte(22)
+    Public ReadOnly Property REG_TMUX_DATA_4_ADDR As Byte = CByte(23)
+    Public ReadOnly Property REG_TMUX_DATA_5_ADDR As Byte = CByte(24)
+    Public ReadOnly Property REG_TMUX_DATA_6_ADDR As Byte = CByte(25)
+    Public ReadOnly Property REG_TMUX_DATA_7_ADDR As Byte = CByte(26)
+    Public ReadOnly Property REG_TMUX_DATA_8_ADDR As Byte = CByte(27)
+    Public ReadOnly Property REG_TMUX_DATA_9_ADDR As Byte = CByte(28)
 
     ''' <summary>
     ''' pvt_device is a plain field, separate from the meType property, so assigning one leaves the
