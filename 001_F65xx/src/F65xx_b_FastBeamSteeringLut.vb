@@ -36,7 +36,7 @@ Public Class f65xx_b_FastBeamSteeringLut
             ' This is thrown before the Try, so a missing file reaches the caller instead of the
             ' message box.
             If Not FileIO.FileSystem.FileExists(value) Then
-                Throw New Exception("LUT File Not Found" & vbCrLf & lutFileName)
+                Throw New Exception("LUT File Not Found" & vbCrLf & value)
 
             End If
             ' Failures below are shown in a message box and not rethrown. The table, file name and

@@ -35,7 +35,7 @@ Public Class f65xx_b_gainLut
             Dim dataNumber As UInt32 = 0
             ' This is checked before the Try, so a missing file throws to the caller.
             If Not FileIO.FileSystem.FileExists(value) Then
-                Throw New Exception("LUT File Not Found" & vbCrLf & lutFileName)
+                Throw New Exception("LUT File Not Found" & vbCrLf & value)
 
             End If
             ' Failures are shown in a message box, not rethrown. The table, file name and size

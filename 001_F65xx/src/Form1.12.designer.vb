@@ -15,22 +15,22 @@ Partial Class Form1
     Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ProgramFbsLutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents trkBasicVgaSetCh1 As F65xx.calneTia
-    Friend WithEvents trkBasicVgaSetCh2 As F65xx.calneTia
-    Friend WithEvents trkBasicVgaSetCh3 As F65xx.calneTia
-    Friend WithEvents trkBasicVgaSetCh4 As F65xx.calneTia
-    Friend WithEvents trkBasicVgaSetCh5 As F65xx.calneTia
-    Friend WithEvents trkBasicVgaSetCh6 As F65xx.calneTia
-    Friend WithEvents trkBasicVgaSetCh7 As F65xx.calneTia
-    Friend WithEvents trkBasicVgaSetCh8 As F65xx.calneTia
-    Friend WithEvents trkBasicPhaseSetCh1 As F65xx.calneTia
-    Friend WithEvents trkBasicPhaseSetCh2 As F65xx.calneTia
-    Friend WithEvents trkBasicPhaseSetCh3 As F65xx.calneTia
-    Friend WithEvents trkBasicPhaseSetCh4 As F65xx.calneTia
-    Friend WithEvents trkBasicPhaseSetCh5 As F65xx.calneTia
-    Friend WithEvents trkBasicPhaseSetCh6 As F65xx.calneTia
-    Friend WithEvents trkBasicPhaseSetCh7 As F65xx.calneTia
-    Friend WithEvents trkBasicPhaseSetCh8 As F65xx.calneTia
+    Friend WithEvents trkBasicVgaSetCh1 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicVgaSetCh2 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicVgaSetCh3 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicVgaSetCh4 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicVgaSetCh5 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicVgaSetCh6 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicVgaSetCh7 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicVgaSetCh8 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicPhaseSetCh1 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicPhaseSetCh2 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicPhaseSetCh3 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicPhaseSetCh4 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicPhaseSetCh5 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicPhaseSetCh6 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicPhaseSetCh7 As F65xx.idtGTRackBar
+    Friend WithEvents trkBasicPhaseSetCh8 As F65xx.idtGTRackBar
     Friend WithEvents tabAdvRegRw As System.Windows.Forms.TabPage
     Friend WithEvents TableLayoutPanel8 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents cbRegisterNames As System.Windows.Forms.ComboBox

@@ -3,7 +3,7 @@ Partial Class Form1
 
     Friend WithEvents chkEnableAdvGainControls As CheckBox
     Friend WithEvents tlpAdvGainPhase As TableLayoutPanel
-    Friend WithEvents trkAdvVgaSetCh2 As zalnoriaGTRackBar
+    Friend WithEvents trkAdvVgaSetCh2 As idtGTRackBar
     Friend WithEvents Label51 As Label
     Friend WithEvents Label84 As Label
     Friend WithEvents Label85 As Label
@@ -22,37 +22,37 @@ Partial Class Form1
     Friend WithEvents chkAdvVgaSync As CheckBox
     Friend WithEvents chkAdvDrvLsbSync As CheckBox
     Friend WithEvents chkAdvPhaseSync As CheckBox
-    Friend WithEvents trkAdvVgaSetCh1 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetMsbCh1 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetLsbCh1 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvPhaseSetCh1 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvVgaSetCh3 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvVgaSetCh4 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvVgaSetCh5 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvVgaSetCh6 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvVgaSetCh7 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvVgaSetCh8 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetMsbCh2 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetMsbCh3 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetMsbCh4 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetMsbCh5 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetMsbCh6 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetMsbCh7 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetMsbCh8 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetLsbCh2 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvPhaseSetCh2 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetLsbCh3 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvPhaseSetCh3 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetLsbCh4 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvPhaseSetCh4 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetLsbCh5 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvPhaseSetCh5 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetLsbCh6 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvPhaseSetCh6 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvPhaseSetCh7 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetLsbCh7 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvDriverSetLsbCh8 As zalnoriaGTRackBar
-    Friend WithEvents trkAdvPhaseSetCh8 As zalnoriaGTRackBar
+    Friend WithEvents trkAdvVgaSetCh1 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetMsbCh1 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetLsbCh1 As idtGTRackBar
+    Friend WithEvents trkAdvPhaseSetCh1 As idtGTRackBar
+    Friend WithEvents trkAdvVgaSetCh3 As idtGTRackBar
+    Friend WithEvents trkAdvVgaSetCh4 As idtGTRackBar
+    Friend WithEvents trkAdvVgaSetCh5 As idtGTRackBar
+    Friend WithEvents trkAdvVgaSetCh6 As idtGTRackBar
+    Friend WithEvents trkAdvVgaSetCh7 As idtGTRackBar
+    Friend WithEvents trkAdvVgaSetCh8 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetMsbCh2 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetMsbCh3 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetMsbCh4 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetMsbCh5 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetMsbCh6 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetMsbCh7 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetMsbCh8 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetLsbCh2 As idtGTRackBar
+    Friend WithEvents trkAdvPhaseSetCh2 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetLsbCh3 As idtGTRackBar
+    Friend WithEvents trkAdvPhaseSetCh3 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetLsbCh4 As idtGTRackBar
+    Friend WithEvents trkAdvPhaseSetCh4 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetLsbCh5 As idtGTRackBar
+    Friend WithEvents trkAdvPhaseSetCh5 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetLsbCh6 As idtGTRackBar
+    Friend WithEvents trkAdvPhaseSetCh6 As idtGTRackBar
+    Friend WithEvents trkAdvPhaseSetCh7 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetLsbCh7 As idtGTRackBar
+    Friend WithEvents trkAdvDriverSetLsbCh8 As idtGTRackBar
+    Friend WithEvents trkAdvPhaseSetCh8 As idtGTRackBar
     Friend WithEvents btnAdvPwdOn As Button
     Friend WithEvents btnAdvPwdOff As Button
     Friend WithEvents chkAdvPwdCh1 As InvertedCheckbox

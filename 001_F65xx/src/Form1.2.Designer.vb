@@ -717,7 +717,7 @@ Partial Class Form1
         Me.trkBasicVgaSetCh1.SliderSize = New System.Drawing.Size(10, 20)
         Me.trkBasicVgaSetCh1.TabIndex = 73
         Me.trkBasicVgaSetCh1.textBoxAlignment = System.Windows.Forms.HorizontalAlignment.Center
-        Me.trkBasicVgaSetCh1.TextBoxDataType = F65xx.calneTia.eTextBoxDataType.[Int]
+        Me.trkBasicVgaSetCh1.TextBoxDataType = F65xx.idtGTRackBar.eTextBoxDataType.[Int]
         Me.trkBasicVgaSetCh1.TextBoxFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.trkBasicVgaSetCh1.textBoxForeColor = System.Drawing.Color.Black
         Me.trkBasicVgaSetCh1.textBoxformatString = ""
@@ -752,7 +752,7 @@ Partial Class Form1
         Me.trkBasicVgaSetCh2.SliderSize = New System.Drawing.Size(10, 20)
         Me.trkBasicVgaSetCh2.TabIndex = 74
         Me.trkBasicVgaSetCh2.textBoxAlignment = System.Windows.Forms.HorizontalAlignment.Center
-        Me.trkBasicVgaSetCh2.TextBoxDataType = F65xx.calneTia.eTextBoxDataType.[Int]
+        Me.trkBasicVgaSetCh2.TextBoxDataType = F65xx.idtGTRackBar.eTextBoxDataType.[Int]
         Me.trkBasicVgaSetCh2.TextBoxFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.trkBasicVgaSetCh2.textBoxForeColor = System.Drawing.Color.Black
         Me.trkBasicVgaSetCh2.textBoxformatString = ""
@@ -787,7 +787,7 @@ Partial Class Form1
         Me.trkBasicVgaSetCh3.SliderSize = New System.Drawing.Size(10, 20)
         Me.trkBasicVgaSetCh3.TabIndex = 75
         Me.trkBasicVgaSetCh3.textBoxAlignment = System.Windows.Forms.HorizontalAlignment.Center
-        Me.trkBasicVgaSetCh3.TextBoxDataType = F65xx.calneTia.eTextBoxDataType.[Int]
+        Me.trkBasicVgaSetCh3.TextBoxDataType = F65xx.idtGTRackBar.eTextBoxDataType.[Int]
         Me.trkBasicVgaSetCh3.TextBoxFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.trkBasicVgaSetCh3.textBoxForeColor = System.Drawing.Color.Black
         Me.trkBasicVgaSetCh3.textBoxformatString = ""
@@ -822,7 +822,7 @@ Partial Class Form1
         Me.trkBasicVgaSetCh4.SliderSize = New System.Drawing.Size(10, 20)
         Me.trkBasicVgaSetCh4.TabIndex = 76
         Me.trkBasicVgaSetCh4.textBoxAlignment = System.Windows.Forms.HorizontalAlignment.Center
-        Me.trkBasicVgaSetCh4.TextBoxDataType = F65xx.calneTia.eTextBoxDataType.[Int]
+        Me.trkBasicVgaSetCh4.TextBoxDataType = F65xx.idtGTRackBar.eTextBoxDataType.[Int]
         Me.trkBasicVgaSetCh4.TextBoxFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.trkBasicVgaSetCh4.textBoxForeColor = System.Drawing.Color.Black
         Me.trkBasicVgaSetCh4.textBoxformatString = ""
@@ -857,7 +857,7 @@ Partial Class Form1
         Me.trkBasicVgaSetCh5.SliderSize = New System.Drawing.Size(10, 20)
         Me.trkBasicVgaSetCh5.TabIndex = 77
         Me.trkBasicVgaSetCh5.textBoxAlignment = System.Windows.Forms.HorizontalAlignment.Center
-        Me.trkBasicVgaSetCh5.TextBoxDataType = F65xx.calneTia.eTextBoxDataType.[Int]
+        Me.trkBasicVgaSetCh5.TextBoxDataType = F65xx.idtGTRackBar.eTextBoxDataType.[Int]
         Me.trkBasicVgaSetCh5.TextBoxFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.trkBasicVgaSetCh5.textBoxForeColor = System.Drawing.Color.Black
         Me.trkBasicVgaSetCh5.textBoxformatString = ""
@@ -892,7 +892,7 @@ Partial Class Form1
         Me.trkBasicVgaSetCh6.SliderSize = New System.Drawing.Size(10, 20)
         Me.trkBasicVgaSetCh6.TabIndex = 78
         Me.trkBasicVgaSetCh6.textBoxAlignment = System.Windows.Forms.HorizontalAlignment.Center
-        Me.trkBasicVgaSetCh6.TextBoxDataType = F65xx.calneTia.eTextBoxDataType.[Int]
+        Me.trkBasicVgaSetCh6.TextBoxDataType = F65xx.idtGTRackBar.eTextBoxDataType.[Int]
         Me.trkBasicVgaSetCh6.TextBoxFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.trkBasicVgaSetCh6.textBoxForeColor = System.Drawing.Color.Black
         Me.trkBasicVgaSetCh6.textBoxformatString = ""
@@ -927,7 +927,7 @@ Partial Class Form1
         Me.trkBasicVgaSetCh7.SliderSize = New System.Drawing.Size(10, 20)
         Me.trkBasicVgaSetCh7.TabIndex = 79
         Me.trkBasicVgaSetCh7.textBoxAlignment = System.Windows.Forms.HorizontalAlignment.Center
-        Me.trkBasicVgaSetCh7.TextBoxDataType = F65xx.calneTia.eTextBoxDataType.[Int]
+        Me.trkBasicVgaSetCh7.TextBoxDataType = F65xx.idtGTRackBar.eTextBoxDataType.[Int]
         Me.trkBasicVgaSetCh7.TextBoxFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.trkBasicVgaSetCh7.textBoxForeColor = System.Drawing.Color.Black
         Me.trkBasicVgaSetCh7.textBoxformatString = ""
@@ -962,7 +962,7 @@ Partial Class Form1
         Me.trkBasicVgaSetCh8.SliderSize = New System.Drawing.Size(10, 20)
         Me.trkBasicVgaSetCh8.TabIndex = 80
         Me.trkBasicVgaSetCh8.textBoxAlignment = System.Windows.Forms.HorizontalAlignment.Center
-        Me.trkBasicVgaSetCh8.TextBoxDataType = F65xx.calneTia.eTextBoxDataType.[Int]
+        Me.trkBasicVgaSetCh8.TextBoxDataType = F65xx.idtGTRackBar.eTextBoxDataType.[Int]
         Me.trkBasicVgaSetCh8.TextBoxFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.trkBasicVgaSetCh8.textBoxForeColor = System.Drawing.Color.Black
         Me.trkBasicVgaSetCh8.textBoxformatString = ""
@@ -997,7 +997,7 @@ Partial Class Form1
         Me.trkBasicPhaseSetCh1.SliderSize = New System.Drawing.Size(10, 20)
         Me.trkBasicPhaseSetCh1.TabIndex = 81
         Me.trkBasicPhaseSetCh1.textBoxAlignment = System.Windows.Forms.HorizontalAlignment.Center
-        Me.trkBasicPhaseSetCh1.TextBoxDataType = F65xx.calneTia.eTextBoxDataType.[Int]
+        Me.trkBasicPhaseSetCh1.TextBoxDataType = F65xx.idtGTRackBar.eTextBoxDataType.[Int]
         Me.trkBasicPhaseSetCh1.TextBoxFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.trkBasicPhaseSetCh1.textBoxForeColor = System.Drawing.Color.Black
         Me.trkBasicPhaseSetCh1.textBoxformatString = ""
@@ -1032,7 +1032,7 @@ Partial Class Form1
         Me.trkBasicPhaseSetCh2.SliderSize = New System.Drawing.Size(10, 20)
         Me.trkBasicPhaseSetCh2.TabIndex = 82
         Me.trkBasicPhaseSetCh2.textBoxAlignment = System.Windows.Forms.HorizontalAlignment.Center
-        Me.trkBasicPhaseSetCh2.TextBoxDataType = F65xx.calneTia.eTextBoxDataType.[Int]
+        Me.trkBasicPhaseSetCh2.TextBoxDataType = F65xx.idtGTRackBar.eTextBoxDataType.[Int]
         Me.trkBasicPhaseSetCh2.TextBoxFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.trkBasicPhaseSetCh2.textBoxForeColor = System.Drawing.Color.Black
         Me.trkBasicPhaseSetCh2.textBoxformatString = ""

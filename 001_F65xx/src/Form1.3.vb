@@ -340,7 +340,7 @@ Partial Public Class Form1
                         ' skipped without any change.
                         Dim setControlType As Type = setControl.GetType
                         If (setControlType = TRACKBAR_TYPE) Then
-                            Dim geTrack As zalnoriaGTRackBar = DirectCast(setControl, zalnoriaGTRackBar)
+                            Dim geTrack As idtGTRackBar = DirectCast(setControl, idtGTRackBar)
                             geTrack.Value = CType(propertyValue, ULong)
                         ElseIf (setControlType = NUMERIC_UPDOWN_TYPE) Then
                             Dim numericCtrl As NumericUpDown = DirectCast(setControl, NumericUpDown)

@@ -71,7 +71,7 @@ Partial Public Class Form1
                         Exit Sub
                     End If
 
-                    Dim tc As telvaTixRackBar = sender
+                    Dim tc As idtGTRackBar = sender
 
 
                     'update duplicates and sync trackbars
@@ -450,7 +450,7 @@ Partial Public Class Form1
     '             senderControl -> Control
     '             controlList ->  list<string>
     ' Return value : nothing
-    Private Sub updateDuplicateTrackbars(ByRef senderControl As telvaTixRackBar, ByRef controlList As List(Of String), Optional ByRef updateOnlyChildControlValues As Boolean = True)
+    Private Sub updateDuplicateTrackbars(ByRef senderControl As idtGTRackBar, ByRef controlList As List(Of String), Optional ByRef updateOnlyChildControlValues As Boolean = True)
 
         ' Same flag handling as updateDuplicateCheckboxes.
         If updateOnlyChildControlValues Then
@@ -460,17 +460,17 @@ Partial Public Class Form1
         Me.SuspendLayout()
         senderControl.SuspendLayout()
         For Each elem In controlList
-            DirectCast(Me.Controls.Find(elem, True)(0), telvaTixRackBar).SuspendLayout()
+            DirectCast(Me.Controls.Find(elem, True)(0), idtGTRackBar).SuspendLayout()
 
         Next
         For Each elem In controlList
             ' The gain sync list calls this with False, so setting Value here raises the linked
             ' trackbar's full change handling.
-            DirectCast(Me.Controls.Find(elem, True)(0), telvaTixRackBar).Value = senderControl.Value
+            DirectCast(Me.Controls.Find(elem, True)(0), idtGTRackBar).Value = senderControl.Value
         Next
 
         For Each elem In controlList
-            DirectCast(Me.Controls.Find(elem, True)(0), telvaTixRackBar).ResumeLayout(False)
+            DirectCast(Me.Controls.Find(elem, True)(0), idtGTRackBar).ResumeLayout(False)
         Next
 
         senderControl.ResumeLayout(False)
@@ -546,7 +546,7 @@ Partial Public Class Form1
             Dim tempCtrl As System.Windows.Forms.Control = Me.Controls.Find(ele, True)(0)
 
             If tempCtrl.GetType() = TRACKBAR_TYPE AndAlso chkBasicPhaseSync.Checked Then
-                Dim trackbar_tempCtrl As telvaTixRackBar = tempCtrl
+                Dim trackbar_tempCtrl As idtGTRackBar = tempCtrl
                 If (trackbar_tempCtrl.Name.StartsWith("trkBasicPhaseSetCh") Or trackbar_tempCtrl.Name.StartsWith("trkAdvPhaseSetCh")) Then
                     Dim name As String = trackbar_tempCtrl.Name
                     Dim sum As Integer = trackbar_tempCtrl.minValue
@@ -564,7 +564,7 @@ Partial Public Class Form1
             End If
             'Check Gain_ins
             If tempCtrl.GetType() = TRACKBAR_TYPE AndAlso ckhBasicEnableLookupTable.Checked Then
-                Dim obj_tempCtrl As telvaTixRackBar = tempCtrl
+                Dim obj_tempCtrl As idtGTRackBar = tempCtrl
                 If (obj_tempCtrl.Name.StartsWith("trkBasicVgaSetCh") Or obj_tempCtrl.Name.StartsWith("trkAdvVgaSetCh")) Then
                     Dim name As String = obj_tempCtrl.Name
                     Dim value As Integer = obj_tempCtrl.maxValue
@@ -605,7 +605,7 @@ Partial Public Class Form1
 
                 Dim ctrlType As Type = tempCtrl.GetType
                 If ctrlType = TRACKBAR_TYPE Then
-                    DirectCast(tempCtrl, telvaTixRackBar).Value = value
+                    DirectCast(tempCtrl, idtGTRackBar).Value = value
                 ElseIf ctrlType = NUMERIC_UPDOWN_TYPE Then
                     DirectCast(tempCtrl, System.Windows.Forms.NumericUpDown).Value = value
                 ElseIf ctrlType = CHECKBOX_TYPE Then

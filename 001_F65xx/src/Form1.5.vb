@@ -68,7 +68,7 @@ Partial Public Class Form1
             'Use look up table
             If (myControl.GetType() = TRACKBAR_TYPE) AndAlso ckhBasicEnableLookupTable.Checked Then
                 'Use LUT in all VGA indexed controls
-                Dim myTrackbar As zalnoriaGTRackBar = DirectCast(myControl, zalnoriaGTRackBar)
+                Dim myTrackbar As idtGTRackBar = DirectCast(myControl, idtGTRackBar)
                 ' Only the VGA sliders of the basic and advanced views are mapped through the gain
                 ' LUT.
                 If myTrackbar.Name.StartsWith("trkBasicVgaSetCh") Or myTrackbar.Name.StartsWith("trkAdvVgaSetCh") Then
@@ -174,7 +174,7 @@ Partial Public Class Form1
                     ' types are silently left unchanged. For checkboxes, any nonzero register
                     ' value means checked.
                     Select Case myType
-                        Case TRACKBAR_TYPE : DirectCast(myControl, zalnoriaGTRackBar).Value = tempValue
+                        Case TRACKBAR_TYPE : DirectCast(myControl, idtGTRackBar).Value = tempValue
                         Case NUMERIC_UPDOWN_TYPE : DirectCast(myControl, NumericUpDown).Value = CDec(tempValue)
                         Case CHECKBOX_TYPE : DirectCast(myControl, CheckBox).Checked = CBool(tempValue)
                         Case INVERTED_CHECKBOX_TYPE : DirectCast(myControl, InvertedCheckbox).Checked = CBool(tempValue)
@@ -266,7 +266,7 @@ exitReading:
                 'Get the property value from this control
                 Dim myType As Type = myControl.GetType()
                 Select Case myType
-                    Case TRACKBAR_TYPE : myValue = DirectCast(myControl, zalnoriaGTRackBar).Value
+                    Case TRACKBAR_TYPE : myValue = DirectCast(myControl, idtGTRackBar).Value
                     ' Convert.ToUInt16 rounds the decimal to the nearest whole number and throws
                     ' OverflowException for values outside 0 to 65535. This call sits outside the
                     ' Try below.
@@ -335,7 +335,7 @@ exitReading:
                 If (Not IsNothing(foundControl)) Then
                     'Perform LUT setting only if there is a valid LUT file loaded
                     'Get the lookup table index for this trackbar's current value
-                    Dim indexToWrite As UInteger = CType(foundControl, zalnoriaGTRackBar).Value
+                    Dim indexToWrite As UInteger = CType(foundControl, idtGTRackBar).Value
                     ' An index missing from the LUT stops the whole method. The channels after it
                     ' are not written, and the success message is not shown.
                     If gainLut.Contains(indexToWrite) Then

@@ -539,4 +539,87 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' Writes the loaded fast beam steering table (fbsLut) into the chip's lookup table memory:
+    ''' entries 0 to 127 of channels 1 to 8, each with the local LUT write at the selected chip
+    ''' address. An entry missing from the table stops the write before anything is sent for it.
+    ''' </summary>
+    Private Sub writeFastBeamSteeringLut()
+
+        If IsNothing(dut) Then Exit Sub
+
+        'Check for a null object before information is present
+        If IsNothing(fbsLut) OrElse fbsLut.lutSize = 0 Then
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("No valid fast beam steering lookup table is loaded." & vbCrLf & _
+                           "The fast beam steering lookup table will not be written.", "No Fast Beam Steering Lookup Table", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
+            Exit Sub
+        End If
+
+        Dim forceOpenBoard As Boolean = False
+        OpenBoard(forceOpenBoard)
+
+        Dim chipAddress As Byte = Convert.ToByte(cbChipAddress.Items.Item(cbChipAddress.SelectedIndex))
+
+        ' One progress step per channel
+        ToolStripProgressBar.Value = 0
+        ToolStripProgressBar.Minimum = 0
+        ToolStripProgressBar.Step = 1
+        ToolStripProgressBar.Maximum = 8
+
+        ' As in programDeviceDefaults, the auto-close timer stays off while writing and is turned
+        ' back on only after success.
+        tmrAutoClose.Enabled = False
+        logBitFieldObj.AddAddressedLogEntry(chipAddress, "Programming device with fast beam steering lookup table")
+        For channel As Integer = 1 To 8
+            Invoke(Sub() updateProgressBar())
+            For lutAddress As Integer = 0 To 127
+                Dim lutEntry As F65xxB_DLL.LutEntry
+                Try
+                    lutEntry = fbsLut.GetLookupTableEntry(CByte(lutAddress), CByte(channel))
+                Catch ex As Exception
+                    Using New CenteredMessageBox(Me)
+                        MessageBox.Show(String.Format("Invalid entry in fast beam steering lookup table: channel {0}, index {1}.", channel, lutAddress) & vbCrLf & _
+                                        "Please verify the loaded lookup table contains every entry.")
+                    End Using
+                    Exit Sub
+                End Try
+
+                Try
+                    dut.WriteLutLocal(CByte(lutAddress), CByte(channel), lutEntry, chipAddress)
+                Catch ex As Exception
+                    ' The inner exception's message is preferred when there is one, as in
+                    ' programDeviceDefaults.
+                    If Not IsNothing(ex.InnerException) Then
+                        logBitFieldObj.AddAddressedLogEntry(chipAddress, logBitFieldObj.RemoveTextUpToColon(ex.InnerException.Message))
+                        Using New CenteredMessageBox(Me)
+                            MessageBox.Show("Exception in writing hardware" + vbCrLf + ex.InnerException.Message)
+                            resetFtdiBoardSyncGui()
+                        End Using
+                        Exit Sub
+                    End If
+                    logBitFieldObj.AddAddressedLogEntry(chipAddress, logBitFieldObj.RemoveTextUpToColon(ex.Message))
+                    Using New CenteredMessageBox(Me)
+                        MessageBox.Show("Exception in writing hardware" + vbCrLf + ex.Message)
+                        resetFtdiBoardSyncGui()
+                    End Using
+                    Exit Sub
+                End Try
+            Next
+            logBitFieldObj.AddAddressedLogEntry(chipAddress, String.Format("Fast beam steering lookup table channel {0} written", channel))
+            Application.DoEvents()
+        Next
+        tmrAutoClose.Enabled = True
+
+        ToolStripProgressBar.Value = ToolStripProgressBar.Maximum
+        ToolStripSentLabel.Text = "Device Value Programmed!"
+        ToolStripSentLabel.ForeColor = Color.Black
+        If tmrProgressBarClear.Enabled Then
+            tmrProgressBarClear.Enabled = False
+        End If
+        tmrProgressBarClear.Enabled = True
+
+    End Sub
+
 End Class

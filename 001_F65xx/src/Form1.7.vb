@@ -284,7 +284,170 @@ Partial Public Class Form1
         CONTROL_CHANGED_VALUE = False
 
     End Sub
-    Private Sub ckhBasicPhaseSync_CheckedChanged(sender As Object, e As EventArgs) Handles chkBasicPhaseSync.CheckedChanged
+
+    ''' <summary>
+    ''' With the lookup table on, each Basic gain slider is an index into gainLut. The slider's
+    ''' ValueChanged goes to trkBasicVgaSetLookupTableSet_ValueChanged, and its own field list is
+    ''' emptied, so control_ValueChanged writes no raw VGA_SET for it. With the table off, each
+    ''' slider maps to its VGA_SET_n field again. Gain sync is kept as chkBasicGainSync_CheckedChanged
+    ''' sets it up: while it is on, only channel 1 carries the handler or the fields.
+    ''' </summary>
+    Private Sub ckhBasicEnableLookupTable_CheckedChanged(sender As Object, e As EventArgs) Handles ckhBasicEnableLookupTable.CheckedChanged
+        ' The designer sets Checked before Load has built the control maps. Load calls this once
+        ' more at its end, after GUI_STARTING_UP is cleared.
+        If GUI_STARTING_UP Then Exit Sub
+
+        ' Removing first keeps a second call from attaching the handler twice.
+        RemoveHandler trkBasicVgaSetCh1.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+        RemoveHandler trkBasicVgaSetCh2.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+        RemoveHandler trkBasicVgaSetCh3.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+        RemoveHandler trkBasicVgaSetCh4.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+        RemoveHandler trkBasicVgaSetCh5.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+        RemoveHandler trkBasicVgaSetCh6.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+        RemoveHandler trkBasicVgaSetCh7.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+        RemoveHandler trkBasicVgaSetCh8.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+
+        If ckhBasicEnableLookupTable.Checked Then
+            AddHandler trkBasicVgaSetCh1.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+            'While syncing, channels 2 to 8 only mirror channel 1
+            If Not chkBasicGainSync.Checked Then
+                AddHandler trkBasicVgaSetCh2.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+                AddHandler trkBasicVgaSetCh3.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+                AddHandler trkBasicVgaSetCh4.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+                AddHandler trkBasicVgaSetCh5.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+                AddHandler trkBasicVgaSetCh6.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+                AddHandler trkBasicVgaSetCh7.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+                AddHandler trkBasicVgaSetCh8.ValueChanged, AddressOf trkBasicVgaSetLookupTableSet_ValueChanged
+            End If
+
+            For i = 1 To 8
+                controlDictionaryToField(String.Format("trkBasicVgaSetCh{0}", i)).Clear()
+            Next
+        Else
+            For i = 1 To 8
+                controlDictionaryToField(String.Format("trkBasicVgaSetCh{0}", i)) = New List(Of String)
+            Next
+
+            ' Synced, channel 1 carries all eight gain fields; otherwise each channel has its own.
+            If chkBasicGainSync.Checked Then
+                For i = 1 To 8
+                    controlDictionaryToField("trkBasicVgaSetCh1").Add(String.Format("VGA_SET_{0}", i))
+                Next
+            Else
+                For i = 1 To 8
+                    controlDictionaryToField(String.Format("trkBasicVgaSetCh{0}", i)).Add(String.Format("VGA_SET_{0}", i))
+                Next
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' With the lookup table on, a Basic gain slider's value is an index into gainLut. The entry's
+    ''' VGA_SET and DR_SET_MSB go to the chip together as DR_MSB_VGA_SET_n = (DR_SET_MSB << 7) Or
+    ''' VGA_SET, as setClassValuesWithControlValues does for all channels. While gain sync is on,
+    ''' channel 1 writes its entry to all eight channels.
+    ''' </summary>
+    Private Sub trkBasicVgaSetLookupTableSet_ValueChanged(sender As Object, e As EventArgs)
+        ' Values set from code (device sync, mirrored sliders) are not written back.
+        If SETTING_DEFAULT_VALUES Then Exit Sub
+        If IsNothing(dut) Then Exit Sub
+
+        'Check for a null object before information is present
+        If IsNothing(gainLut) OrElse gainLut.lutSize = 0 Then
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Invalid index in lookup table. Please verify there is a valid lookup table loaded.")
+            End Using
+            Exit Sub
+        End If
+
+        Dim trackbar As idtGTRackBar = CType(sender, idtGTRackBar)
+        ' The channel is the last character of the name, so "trkBasicVgaSetCh3" is channel 3.
+        Dim firstChannel As Integer = Integer.Parse(trackbar.Name(trackbar.Name.Length - 1))
+        Dim lastChannel As Integer = firstChannel
+        If chkBasicGainSync.Checked AndAlso firstChannel = 1 Then
+            lastChannel = 8
+        End If
+
+        'Get the lookup table index for this trackbar's current value
+        Dim indexToWrite As UInteger = trackbar.Value
+        ' Contains throws for an index at or above lutSize, which counts as not contained.
+        Dim indexFound As Boolean = False
+        Try
+            indexFound = gainLut.Contains(indexToWrite)
+        Catch ex As Exception
+            indexFound = False
+        End Try
+        If Not indexFound Then
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Invalid index in lookup table. Please verify the loaded lookup table contains index " + indexToWrite.ToString)
+            End Using
+            Exit Sub
+        End If
+
+        'Get the 2 register values associated with this index
+        Dim lutEntry As f65xx_b_gainLutEntry = gainLut.GetLookupTableEntry(indexToWrite)
+        Dim vgaSetValue As UShort = lutEntry.VGA_SET
+        Dim drSetMsbValue As UShort = lutEntry.DR_SET_MSB
+
+        'Concatenate the value as it would be  shared between DR_SET_MSB and VGA_SET registers.
+        Dim drSetMsbVgaSetValue As UShort = ((lutEntry.DR_SET_MSB << 7) Or lutEntry.VGA_SET)
+
+        'Open the board
+        OpenBoard(False)
+
+        For ch As Integer = firstChannel To lastChannel
+            Try
+                'Log Transaction
+                Dim VGA_Ch As String = String.Format("VGA_SET_{0}", ch)
+                Dim DR_MSB_Ch As String = String.Format("DR_SET_MSB_{0}", ch)
+
+                'Write the value to the hardware
+                Dim comboRegisterKey As String = String.Format("DR_MSB_VGA_SET_{0}", ch)
+                Dim propertyInfoReg As System.Reflection.PropertyInfo = DUT_TYPE.GetProperty(comboRegisterKey, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic)
+
+                'display in read/write in log window
+                logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.WRITE, CInt(cbChipAddress.Items(cbChipAddress.SelectedIndex)), VGA_Ch, vgaSetValue)
+                logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.WRITE, CInt(cbChipAddress.Items(cbChipAddress.SelectedIndex)), DR_MSB_Ch, drSetMsbValue)
+
+                'Write to the DUT via the property set
+                propertyInfoReg.SetValue(dut, drSetMsbVgaSetValue)
+            Catch ex As Exception
+                'Display a message box showing the caught exception
+                If IsNothing(ex.InnerException) = False Then
+                    Dim formattedErrorMessage As String = logBitFieldObj.RemoveTextUpToColon(ex.InnerException.Message)
+                    logBitFieldObj.AddAddressedLogEntry(CInt(cbChipAddress.Items(cbChipAddress.SelectedIndex)), formattedErrorMessage)
+                    Using New CenteredMessageBox(Me)
+                        MessageBox.Show("Exception in writing hardware" & vbNewLine & ex.InnerException.Message)
+                        resetFtdiBoardSyncGui()
+                    End Using
+                    Exit Sub
+                End If
+                Dim formattedErrorMessage2 As String = logBitFieldObj.RemoveTextUpToColon(ex.Message)
+                logBitFieldObj.AddAddressedLogEntry(CInt(cbChipAddress.Items(cbChipAddress.SelectedIndex)), formattedErrorMessage2)
+                Using New CenteredMessageBox(Me)
+                    MessageBox.Show("Exception in writing hardware" & vbNewLine & ex.Message)
+                    resetFtdiBoardSyncGui()
+                End Using
+                Exit Sub
+            End Try
+        Next
+
+        ' Maximize the progress bar
+        ToolStripProgressBar.Maximum = 100
+        ToolStripProgressBar.Value = 98
+        Me.Invoke(Sub() updateProgressBar())
+        ToolStripSentLabel.ForeColor = Color.Black
+        ToolStripSentLabel.Text = "Device Value Programmed!"
+
+        If (tmrProgressBarClear.Enabled) Then
+            tmrProgressBarClear.Enabled = False
+        End If
+        tmrProgressBarClear.Enabled = True
+
+    End Sub
+
+    Private Sub ckhBasicPhaseSync_CheckedChanged(sender As Object, e As EventArgs) Handles chkBasicPhaseSync.CheckedChanged, chkAdvPhaseSync.CheckedChanged
 
         ' Setting the other tab's checkbox raises CheckedChanged again. The flag makes that nested
         ' call return at once, so the sync work below runs only once. Any caller that holds
