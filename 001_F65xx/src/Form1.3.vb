@@ -98,8 +98,16 @@ Partial Public Class Form1
         End Try
 
         ' The old instance is closed first and any error is ignored, because the hardware may
-        ' already be in a failed state.
+        ' already be in a failed state. The new one keeps its settings and events.
+        Dim oldDut As F65xxB_DLL.F65xx = dut
         dut = New F65xxB_DLL.F65xx
+        dut.chipAddress = oldDut.chipAddress
+        dut.READBACK_EVERY_WRITE = oldDut.READBACK_EVERY_WRITE
+        AddHandler dut.RegisterWritten, AddressOf Me.dutClass_registerWritten
+        AddHandler dut.RegisterRead, AddressOf Me.dutClass_registerRead
+        AddHandler dut.RegisterWriteError, AddressOf Me.dutClass_registerWriteError
+        AddHandler dut.RegisterReadError, AddressOf Me.dutClass_registerReadError
+        AddHandler dut.PropertyChanged, AddressOf Me.dutClass_ValueChanged
         Try
             ' If no device type is selected this throws. The error is swallowed and the type stays
             ' unset.

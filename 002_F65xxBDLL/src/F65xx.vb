@@ -178,7 +178,7 @@ Partial Public Class F65xx
     ''' <summary>
     ''' The array is Nothing until it is allocated, so indexing it before that throws.
     ''' </summary>
-    Private DEVICES() As DeviceOptions
+    Public DEVICES() As DeviceOptions
     ''' <summary>
     ''' One board configuration serves the direct adapter and the other the level-shifted one. They
     ''' pair with IoInterface and IoInterfaceLevShift below.

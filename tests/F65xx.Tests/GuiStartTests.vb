@@ -1,0 +1,157 @@
+Imports System.Reflection
+Imports F65xx
+
+''' <summary>
+''' The program's start and the GUI's own classes, through Form1 as the program runs it
+''' </summary>
+Public Class GuiStartTests
+
+    <Fact>
+    Public Sub StartFindsTheBoardAndListsTheDevices()
+        FormHarness.Run(
+            Sub(h)
+                Assert.Equal("FT65XX01", h.Form.cbAdapterSerialNumbers.Text)
+                Assert.Equal("USB interface board connected.", h.Form.toolStrLblConnectionStatus.Text)
+                Assert.Equal(New String() {"F6521", "F6522", "F6513"}, h.Form.cbChipDeviceType.Items.Cast(Of String)().ToArray())
+                Assert.StartsWith(h.Form.cbChipDeviceType.Text, h.Form.rtbDeviceInfo.Text)
+                Assert.Empty(h.Messages)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StartWithoutBoardSaysNone()
+        FormHarness.Run(
+            Sub(h)
+                Assert.Equal("None", h.Form.cbAdapterSerialNumbers.Text)
+                Assert.Equal("Please connect USB interface board.", h.Form.toolStrLblConnectionStatus.Text)
+            End Sub, boards:="none")
+    End Sub
+
+    <Fact>
+    Public Sub GainSliderWritesTheGainTableEntry()
+        FormHarness.Run(
+            Sub(h)
+                h.Form.chkEnableBitFieldLog.Checked = True
+                Dim entry = CType(h.GetField("gainLut"), f65xx_b_gainLut).GetLookupTableEntry(70UI)
+                Assert.NotEqual(entry.VGA_SET, CUShort(70 - 1))
+
+                h.Form.trkBasicVgaSetCh3.Value = 70
+                Assert.Contains("VGA_SET_3", h.BitFieldLog)
+
+                ' Read All shows the chip's VGA_SET on the Advanced slider and keeps the index
+                Assert.NotEqual(CInt(entry.VGA_SET), h.Form.trkAdvVgaSetCh3.Value)
+                h.Click(h.Form.btnReadAllBitField)
+                Assert.Equal(CInt(entry.VGA_SET), h.Form.trkAdvVgaSetCh3.Value)
+                Assert.Equal(entry.DR_SET_MSB, h.Dut.getClassVariableValue("DR_SET_MSB_3"))
+                Assert.Equal(70, h.Form.trkBasicVgaSetCh3.Value)
+                Assert.Empty(h.Messages)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChannelEnableBoxWritesThePowerDownBit()
+        FormHarness.Run(
+            Sub(h)
+                h.Form.chkBasicPwdCh2.Checked = False
+                h.Form.chkBasicPwdCh2.Checked = True
+                h.Dut.SetDevice(h.Form.cbChipDeviceType.Text)
+                h.Dut.read_CH_SET(2)
+                Assert.Equal(CUShort(1), h.Dut.getClassVariableValue("CH_PWD_2"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HardwareErrorResetKeepsTheEventsAndSettings()
+        FormHarness.Run(
+            Sub(h)
+                h.Form.chkEnableRegLog.Checked = True
+                h.Form.VerifyEveryWriteToolStripMenuItem.PerformClick()
+                Dim before = h.Dut
+                Assert.True(before.READBACK_EVERY_WRITE)
+                GetType(Form1).GetMethod("resetFtdiBoardSyncGui").Invoke(h.Form, Nothing)
+
+                Assert.NotSame(before, h.Dut)
+                Assert.Single(h.Messages)
+                Assert.True(h.Dut.READBACK_EVERY_WRITE)
+                Dim logged = h.Form.txtRegisterLog.TextLength
+                h.Dut.WriteRegister(h.Dut.getPropertyValue("REG_SCRATCH_ADDR"), &H1234)
+                Assert.Contains("0x1234", h.Form.txtRegisterLog.Text.Substring(logged))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveLogWritesTheLogToTheChosenFile()
+        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
+        Try
+            FormHarness.Run(
+                Sub(h)
+                    h.Form.chkEnableBitFieldLog.Checked = True
+                    h.Form.trkBasicVgaSetCh1.Value = 5
+                    h.FileAnswers.Enqueue(file)
+                    h.Click(h.Form.btnSaveFieldLog)
+                End Sub)
+            Dim saved = IO.File.ReadAllText(file)
+            Assert.Contains("Device Field Name", saved)
+            Assert.Contains("VGA_SET_1", saved)
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GainTableWithTooFewRowsKeepsTheLoadedTable()
+        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".csv")
+        IO.File.WriteAllLines(file, Enumerable.Range(0, 10).Select(Function(i) String.Format("{0},{0},0", i)))
+        Try
+            FormHarness.Run(
+                Sub(h)
+                    Dim gainLut = CType(h.GetField("gainLut"), f65xx_b_gainLut)
+                    Dim loaded = gainLut.lutFileName
+                    Dim entry = gainLut.GetLookupTableEntry(100UI)
+                    gainLut.lutFileName = file
+                    Assert.Contains("rows", Assert.Single(h.Messages))
+                    Assert.Equal(loaded, gainLut.lutFileName)
+                    Assert.Equal(entry.VGA_SET, gainLut.GetLookupTableEntry(100UI).VGA_SET)
+                    Assert.Throws(Of Exception)(Sub() gainLut.GetLookupTableEntry(128UI))
+                End Sub)
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SliderTakesTypedValuesWithinItsRange()
+        Using host As New Form()
+            Dim slider As New idtGTRackBar With {.minValue = 0, .maxValue = 127}
+            host.Controls.Add(slider)
+            host.Show()
+            Dim changes As Integer = 0
+            AddHandler slider.ValueChanged, Sub() changes += 1
+            Dim box = slider.Controls.OfType(Of TextBox)().Single()
+
+            box.Text = "42"
+            box.Focus()
+            SendEnter(box)
+            Assert.Equal(42, slider.Value)
+            Assert.Equal(1, changes)
+
+            box.Text = "500"
+            SendEnter(box)
+            Assert.Equal(127, slider.Value)
+
+            box.Text = "abc"
+            SendEnter(box)
+            Assert.Equal(127, slider.Value)
+            Assert.Equal("127", box.Text)
+
+            slider.Value = 3
+            Assert.Equal("3", box.Text)
+        End Using
+    End Sub
+
+    Private Shared Sub SendEnter(box As TextBox)
+        Dim onKeyDown = GetType(TextBox).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic)
+        onKeyDown.Invoke(box, New Object() {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+End Class
