@@ -183,9 +183,9 @@ Public Class f65xx_b_FastBeamSteeringLut
             Throw New Exception("Invalid lookup table")
         End If
 
-        ' The index is compared with lutSize, the channel count, so index 8 or above throws
-        ' instead of returning False.
-        If (index >= lutSize) Then
+        ' lutSize is 8, the channel count, so as in GetLookupTableEntry channels above 8 are
+        ' rejected here.
+        If (channel > lutSize) Then
             Throw New Exception("Invalid lookup table index")
         End If
 

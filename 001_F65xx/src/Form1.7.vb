@@ -833,5 +833,253 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    Private Sub OpenSettingsFileMenuItem_Click(sender As Object, e As EventArgs) Handles OpenSettingsFileMenuItem.Click
+        If IsNothing(dut) Then Exit Sub
+
+        Dim fileName As String
+        Using openDialog As New OpenFileDialog()
+            openDialog.Title = "Load Device Settings File"
+            openDialog.Filter = "XML files (*.xml)|*.xml|All files (*.*)|*.*"
+            openDialog.InitialDirectory = deviceSettingOpenPath
+            If openDialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            fileName = openDialog.FileName
+        End Using
+
+        deviceSettingOpenPath = IO.Path.GetDirectoryName(fileName)
+        loadSettingsFileIntoDevice(fileName)
+    End Sub
+
+    Private Sub SaveSettingsFileMenuItem_Click(sender As Object, e As EventArgs) Handles SaveSettingsFileMenuItem.Click
+        If IsNothing(dut) Then Exit Sub
+
+        Dim fileName As String
+        Using saveDialog As New SaveFileDialog()
+            saveDialog.Title = "Save Device Settings File"
+            saveDialog.Filter = "XML files (*.xml)|*.xml|All files (*.*)|*.*"
+            saveDialog.DefaultExt = "xml"
+            saveDialog.AddExtension = True
+            saveDialog.InitialDirectory = deviceSettingOpenPath
+            saveDialog.FileName = IO.Path.GetFileName(defaultSettingsFileNamePath)
+            If saveDialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            fileName = saveDialog.FileName
+        End Using
+
+        deviceSettingOpenPath = IO.Path.GetDirectoryName(fileName)
+        logBitFieldObj.AddLogEntry("Saving device settings file " & fileName)
+        ' The class values are saved: the values last written to or read from the chip.
+        ' saveSettingsFile shows its own message box on an error.
+        Using New CenteredMessageBox(Me)
+            dut.saveSettingsFile(fileName)
+        End Using
+    End Sub
+
+    Private Sub OpenBiasFileMenuItem_Click(sender As Object, e As EventArgs) Handles OpenBiasFileMenuItem.Click
+        If IsNothing(dut) Then Exit Sub
+
+        Dim confirmationResult As DialogResult
+        Using New CenteredMessageBox(Me)
+            confirmationResult = MessageBox.Show(warningMessage, "Custom Bias File Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
+        End Using
+        If confirmationResult <> DialogResult.OK Then Exit Sub
+
+        Dim fileName As String
+        Using openDialog As New OpenFileDialog()
+            openDialog.Title = "Open Custom Bias File"
+            openDialog.Filter = "XML files (*.xml)|*.xml|All files (*.*)|*.*"
+            openDialog.InitialDirectory = biasOpenPath
+            If openDialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            fileName = openDialog.FileName
+        End Using
+
+        biasOpenPath = IO.Path.GetDirectoryName(fileName)
+        ' A bias file is a register configuration file, read like a device settings file.
+        loadSettingsFileIntoDevice(fileName)
+    End Sub
+
+    ''' <summary>
+    ''' Reads a settings file into the class, shows its values in the controls and writes the
+    ''' controls to the chip, as Reset and Update All do. loadSettingsFile reports a bad file in its
+    ''' own message box and leaves the class as it was, so the controls and the chip are then only
+    ''' written again with the values they already hold.
+    ''' </summary>
+    Private Sub loadSettingsFileIntoDevice(fileName As String)
+        Try
+            logBitFieldObj.AddLogEntry("Loading settings file " & fileName)
+            Using New CenteredMessageBox(Me)
+                dut.loadSettingsFile(fileName)
+            End Using
+
+            setControlsWithClassValues()
+
+            Dim successfulOpen As Boolean = False
+            OpenBoard(successfulOpen)
+
+            setClassValuesWithControlValues()
+        Catch ex As Exception
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("There was an exception loading the settings file." & vbNewLine & ex.Message, "Error loading settings file", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
+        End Try
+    End Sub
+
+    Private Sub OpenGainLutMenuItem_Click(sender As Object, e As EventArgs) Handles OpenGainLutMenuItem.Click
+        Dim fileName As String
+        Using openDialog As New OpenFileDialog()
+            openDialog.Title = "Load Gain Mapping Table"
+            openDialog.Filter = "CSV files (*.csv)|*.csv|All files (*.*)|*.*"
+            openDialog.InitialDirectory = gainOpenPath
+            If openDialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            fileName = openDialog.FileName
+        End Using
+
+        Try
+            gainLut.lutFileName = fileName
+        Catch ex As Exception
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Unable to load the gain mapping file." & vbNewLine & ex.Message, "Error loading gain mapping file", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
+            Exit Sub
+        End Try
+        ' A rejected file has been reported by the setter, which keeps the old table and its name.
+        If gainLut.lutFileName <> fileName Then Exit Sub
+
+        gainOpenPath = IO.Path.GetDirectoryName(fileName)
+        logBitFieldObj.AddLogEntry("Gain mapping table loaded from " & fileName)
+
+        ' With the lookup table on, each Basic gain slider's index now stands for the new table's
+        ' entry, which is written to the chip for every channel.
+        If ckhBasicEnableLookupTable.Checked Then
+            For Each trackbar As idtGTRackBar In New idtGTRackBar() {trkBasicVgaSetCh1, trkBasicVgaSetCh2, trkBasicVgaSetCh3, trkBasicVgaSetCh4,
+                                                                    trkBasicVgaSetCh5, trkBasicVgaSetCh6, trkBasicVgaSetCh7, trkBasicVgaSetCh8}
+                trkBasicVgaSetLookupTableSet_ValueChanged(trackbar, e)
+            Next
+        End If
+    End Sub
+
+    Private Sub OpenFastBeamSteeringLutMenuItem_Click(sender As Object, e As EventArgs) Handles OpenFastBeamSteeringLutMenuItem.Click
+        Dim fileName As String
+        Using openDialog As New OpenFileDialog()
+            openDialog.Title = "Load Fast Beam Steering Lookup Table"
+            openDialog.Filter = "CSV files (*.csv)|*.csv|All files (*.*)|*.*"
+            openDialog.InitialDirectory = fbsLutOpenPath
+            If openDialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            fileName = openDialog.FileName
+        End Using
+
+        Try
+            fbsLut.lutFileName = fileName
+        Catch ex As Exception
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Unable to load the fast beam steering lookup table file." & vbNewLine & ex.Message, "Error loading fast beam steering lookup table", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
+            Exit Sub
+        End Try
+        ' A rejected file has been reported by the setter, which keeps the old table and its name.
+        If fbsLut.lutFileName <> fileName Then Exit Sub
+
+        fbsLutOpenPath = IO.Path.GetDirectoryName(fileName)
+        logBitFieldObj.AddLogEntry("Fast beam steering lookup table loaded from " & fileName)
+    End Sub
+
+    Private Sub ProgramFbsLutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProgramFbsLutToolStripMenuItem.Click
+        If IsNothing(dut) Then Exit Sub
+
+        If Not VALID_ADAPTER_CONNECTED Then
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("No USB Interface adapter is present." & vbNewLine & "Writing will be cancelled", "No USB Interface Adapter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
+            Exit Sub
+        End If
+
+        ' The writes let clicks through (DoEvents), so the item is off until the table is written.
+        ProgramFbsLutToolStripMenuItem.Enabled = False
+        writeFastBeamSteeringLut()
+        ProgramFbsLutToolStripMenuItem.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Reads the chip ID register and selects the device of the matching DEVICES entry, which runs
+    ''' cbChipDeviceType_SelectedIndexChanged. The list holds only SUPPORTED_DEVICES, so an R1 part
+    ''' is reported and not selected.
+    ''' </summary>
+    Private Sub btnAutoDetectDevice_Click(sender As Object, e As EventArgs) Handles btnAutoDetectDevice.Click
+        If IsNothing(dut) Then Exit Sub
+
+        ' The button has been answered, so it stops blinking.
+        If tmrDetectNotification.Enabled Then
+            tmrDetectNotification.Enabled = False
+            btnAutoDetectDevice.BackColor = Color.FromKnownColor(KnownColor.Control)
+        End If
+
+        If Not VALID_ADAPTER_CONNECTED Then
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("No USB Interface adapter is present." & vbNewLine & "Device detection will be cancelled", "No USB Interface Adapter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
+            Exit Sub
+        End If
+
+        Dim successfulOpen As Boolean = False
+        OpenBoard(successfulOpen)
+
+        If Not dut.IsOpen Then
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("The USB Interface adapter could not be opened." & vbNewLine & "Device detection will be cancelled", "No USB Interface Adapter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
+            Exit Sub
+        End If
+
+        Dim chipAddress As Integer = Convert.ToInt32(cbChipAddress.Items.Item(cbChipAddress.SelectedIndex))
+        Dim maskVer As UShort
+        Dim chipId As UShort
+        Dim freqBand As UShort
+        Try
+            ' One read of the register. The class values are taken afterwards, because each of the
+            ' MASK_VER, CHIP_ID and FREQ_BAND getters would read the register again.
+            dut.read_CHIP_ID_VER()
+            maskVer = dut.getClassVariableValue("MASK_VER")
+            chipId = dut.getClassVariableValue("CHIP_ID")
+            freqBand = dut.getClassVariableValue("FREQ_BAND")
+            logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, chipAddress, "MASK_VER", maskVer)
+            logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, chipAddress, "CHIP_ID", chipId)
+            logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, chipAddress, "FREQ_BAND", freqBand)
+        Catch ex As Exception
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("There was an exception reading the device ID from the chip." & vbNewLine & ex.Message, "Error reading device ID", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
+            Exit Sub
+        End Try
+
+        Dim detectedDevice As String = Nothing
+        For Each deviceEntry As F65xxB_DLL.DeviceOptions In dut.DEVICES
+            If deviceEntry.MASK_VER = maskVer AndAlso deviceEntry.CHIP_ID = chipId AndAlso deviceEntry.FREQ_BAND = freqBand Then
+                detectedDevice = deviceEntry.DEVICE_TYPE.ToString()
+                Exit For
+            End If
+        Next
+
+        If IsNothing(detectedDevice) Then
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show(String.Format("The device ID read from the chip (MASK_VER {0}, CHIP_ID {1}, FREQ_BAND {2}) is not a known device.", maskVer, chipId, freqBand) & vbNewLine &
+                                "Please check the chip address and the connections, or select the device by hand.", "Unknown Device", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            End Using
+            Exit Sub
+        End If
+
+        logBitFieldObj.AddAddressedLogEntry(chipAddress, "Detected device " & detectedDevice)
+
+        Dim deviceIndex As Integer = cbChipDeviceType.Items.IndexOf(detectedDevice)
+        If deviceIndex < 0 Then
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show(String.Format("The detected device {0} is not supported by this software.", detectedDevice), "Unsupported Device", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            End Using
+        ElseIf deviceIndex = cbChipDeviceType.SelectedIndex Then
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show(String.Format("The detected device {0} is already selected.", detectedDevice), "Device Detected", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End Using
+        Else
+            ' Runs cbChipDeviceType_SelectedIndexChanged, which sets up the device and its tables.
+            cbChipDeviceType.SelectedIndex = deviceIndex
+        End If
+    End Sub
 
 End Class

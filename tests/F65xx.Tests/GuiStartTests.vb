@@ -61,6 +61,22 @@ Public Class GuiStartTests
     End Sub
 
     <Fact>
+    Public Sub TemperatureMeasurementShowsTheDieTemperature()
+        Environment.SetEnvironmentVariable("F65XX_STUB_TEMPERATURE_C", "60")
+        Try
+            FormHarness.Run(
+                Sub(h)
+                    h.Click(h.Form.btnBasicAdcMeasTemp)
+                    h.WaitUntil(Function() h.Form.btnBasicAdcMeasTemp.Enabled)
+                    Assert.InRange(Double.Parse(h.Form.tbBasicAdcValueTemp.Text, Globalization.CultureInfo.InvariantCulture), 59.0, 61.0)
+                    Assert.Empty(h.Messages)
+                End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("F65XX_STUB_TEMPERATURE_C", Nothing)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub HardwareErrorResetKeepsTheEventsAndSettings()
         FormHarness.Run(
             Sub(h)
