@@ -103,9 +103,7 @@ Friend Class FormHarness
                 Messages.Add(CStr(type.GetField("msgbox_text", Flags).GetValue(open)))
                 Dim buttons = CType(type.GetField("buttons", Flags).GetValue(open), Button())
                 Dim wanted As DialogResult = If(MessageAnswers.Count > 0, MessageAnswers.Dequeue(), DialogResult.OK)
-                Dim button = buttons.FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.DialogResult = wanted)
-                If button Is Nothing Then button = buttons.First(Function(b) b IsNot Nothing)
-                button.PerformClick()
+                buttons.First(Function(b) b IsNot Nothing AndAlso b.Text.Replace("&", "") = wanted.ToString()).PerformClick()
             Else
                 Dim ownerField = type.GetField("owner", Flags)
                 Dim dialog = If(ownerField Is Nothing, Nothing, TryCast(ownerField.GetValue(open), FileDialog))

@@ -61,6 +61,33 @@ Public Class GuiStartTests
     End Sub
 
     <Fact>
+    Public Sub ProgramRecommendedWritesTheDeviceDefaults()
+        FormHarness.Run(
+            Sub(h)
+                h.Form.chkEnableBitFieldLog.Checked = True
+                h.Form.btnSetDefaults.PerformClick()
+                Assert.Contains("PA_BIAS_1", h.BitFieldLog)
+                Dim chBias1 = h.Dut.ReadRegister(h.Dut.getPropertyValue("REG_CH_BIAS_1_ADDR"))
+                Assert.NotEqual(0UI, chBias1)
+                Assert.Equal(CUInt(h.Dut.getClassVariableValue("PA_BIAS_1")), chBias1 >> 12)
+            End Sub, boards:="BRD-DEFAULTS")
+    End Sub
+
+    <Fact>
+    Public Sub ToggleResetLineClearsTheChipAndReadsItBack()
+        FormHarness.Run(
+            Sub(h)
+                h.Form.btnSetDefaults.PerformClick()
+                h.MessageAnswers.Enqueue(DialogResult.Yes)
+                h.MessageAnswers.Enqueue(DialogResult.No)
+                h.Form.btnToggleReset.PerformClick()
+                Assert.Equal("Reset complete.", h.Messages.Last())
+                Assert.Equal(0UI, h.Dut.ReadRegister(h.Dut.getPropertyValue("REG_CH_BIAS_1_ADDR")))
+                Assert.Equal(CUShort(0), h.Dut.getClassVariableValue("PA_BIAS_1"))
+            End Sub, boards:="BRD-RESET")
+    End Sub
+
+    <Fact>
     Public Sub TemperatureMeasurementShowsTheDieTemperature()
         Environment.SetEnvironmentVariable("F65XX_STUB_TEMPERATURE_C", "60")
         Try
