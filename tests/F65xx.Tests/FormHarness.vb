@@ -13,7 +13,9 @@ Friend Class FormHarness
 
     ''' <summary>Texts of the message boxes shown, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
-    ''' <summary>Buttons to press in the next message boxes; OK (or the first button) when empty.</summary>
+    ''' <summary>Other dialogs shown (title, then the text of their rich text box); each is closed.</summary>
+    Public ReadOnly Dialogs As New List(Of String)
+    ''' <summary>Buttons to press in the next message boxes; OK when empty.</summary>
     Public ReadOnly MessageAnswers As New Queue(Of DialogResult)
     ''' <summary>File names to give the next file dialogs; Cancel when empty.</summary>
     Public ReadOnly FileAnswers As New Queue(Of String)
@@ -96,6 +98,10 @@ Friend Class FormHarness
         End Get
     End Property
 
+    Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) New Control() {c}.Concat(AllControls(c)))
+    End Function
+
     Private Sub AnswerDialogs(sender As Object, e As EventArgs)
         For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             Dim type As Type = open.GetType()
@@ -107,7 +113,13 @@ Friend Class FormHarness
             Else
                 Dim ownerField = type.GetField("owner", Flags)
                 Dim dialog = If(ownerField Is Nothing, Nothing, TryCast(ownerField.GetValue(open), FileDialog))
-                If dialog Is Nothing Then Continue For
+                If dialog Is Nothing Then
+                    If open.Modal AndAlso ownerField Is Nothing Then
+                        Dialogs.Add(open.Text & vbLf & String.Join(vbLf, AllControls(open).OfType(Of RichTextBox)().Select(Function(r) r.Text)))
+                        open.Close()
+                    End If
+                    Continue For
+                End If
                 Dim dialogType As Type = GetType(FileDialog)
                 If FileAnswers.Count > 0 Then
                     CType(dialogType.GetField("fileNameComboBox", Flags).GetValue(dialog), ComboBox).Text = FileAnswers.Dequeue()

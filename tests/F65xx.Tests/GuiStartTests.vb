@@ -88,6 +88,15 @@ Public Class GuiStartTests
     End Sub
 
     <Fact>
+    Public Sub HelpMenuShowsTheDriverInstructions()
+        FormHarness.Run(
+            Sub(h)
+                h.Form.InstallIODriversToolStripMenuItem.PerformClick()
+                Assert.Contains("D2XX", Assert.Single(h.Dialogs))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TemperatureMeasurementShowsTheDieTemperature()
         Environment.SetEnvironmentVariable("F65XX_STUB_TEMPERATURE_C", "60")
         Try
