@@ -836,14 +836,8 @@ Partial Public Class Form1
     Private Sub OpenSettingsFileMenuItem_Click(sender As Object, e As EventArgs) Handles OpenSettingsFileMenuItem.Click
         If IsNothing(dut) Then Exit Sub
 
-        Dim fileName As String
-        Using openDialog As New OpenFileDialog()
-            openDialog.Title = "Load Device Settings File"
-            openDialog.Filter = "XML files (*.xml)|*.xml|All files (*.*)|*.*"
-            openDialog.InitialDirectory = deviceSettingOpenPath
-            If openDialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-            fileName = openDialog.FileName
-        End Using
+        Dim fileName As String = pickFileToOpen("Load Device Settings File", "XML", deviceSettingOpenPath)
+        If IsNothing(fileName) Then Exit Sub
 
         deviceSettingOpenPath = IO.Path.GetDirectoryName(fileName)
         loadSettingsFileIntoDevice(fileName)
@@ -882,14 +876,8 @@ Partial Public Class Form1
         End Using
         If confirmationResult <> DialogResult.OK Then Exit Sub
 
-        Dim fileName As String
-        Using openDialog As New OpenFileDialog()
-            openDialog.Title = "Open Custom Bias File"
-            openDialog.Filter = "XML files (*.xml)|*.xml|All files (*.*)|*.*"
-            openDialog.InitialDirectory = biasOpenPath
-            If openDialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-            fileName = openDialog.FileName
-        End Using
+        Dim fileName As String = pickFileToOpen("Open Custom Bias File", "XML", biasOpenPath)
+        If IsNothing(fileName) Then Exit Sub
 
         biasOpenPath = IO.Path.GetDirectoryName(fileName)
         ' A bias file is a register configuration file, read like a device settings file.
@@ -922,15 +910,23 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub OpenGainLutMenuItem_Click(sender As Object, e As EventArgs) Handles OpenGainLutMenuItem.Click
-        Dim fileName As String
+    ''' <summary>
+    ''' Asks for an XML or CSV file to open, starting in the given folder
+    ''' </summary>
+    ''' <returns>The file name, or Nothing when the user cancels</returns>
+    Private Function pickFileToOpen(title As String, fileType As String, initialDirectory As String) As String
         Using openDialog As New OpenFileDialog()
-            openDialog.Title = "Load Gain Mapping Table"
-            openDialog.Filter = "CSV files (*.csv)|*.csv|All files (*.*)|*.*"
-            openDialog.InitialDirectory = gainOpenPath
-            If openDialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-            fileName = openDialog.FileName
+            openDialog.Title = title
+            openDialog.Filter = String.Format("{0} files (*.{1})|*.{1}|All files (*.*)|*.*", fileType, fileType.ToLower())
+            openDialog.InitialDirectory = initialDirectory
+            If openDialog.ShowDialog(Me) <> DialogResult.OK Then Return Nothing
+            Return openDialog.FileName
         End Using
+    End Function
+
+    Private Sub OpenGainLutMenuItem_Click(sender As Object, e As EventArgs) Handles OpenGainLutMenuItem.Click
+        Dim fileName As String = pickFileToOpen("Load Gain Mapping Table", "CSV", gainOpenPath)
+        If IsNothing(fileName) Then Exit Sub
 
         Try
             gainLut.lutFileName = fileName
@@ -957,14 +953,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OpenFastBeamSteeringLutMenuItem_Click(sender As Object, e As EventArgs) Handles OpenFastBeamSteeringLutMenuItem.Click
-        Dim fileName As String
-        Using openDialog As New OpenFileDialog()
-            openDialog.Title = "Load Fast Beam Steering Lookup Table"
-            openDialog.Filter = "CSV files (*.csv)|*.csv|All files (*.*)|*.*"
-            openDialog.InitialDirectory = fbsLutOpenPath
-            If openDialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-            fileName = openDialog.FileName
-        End Using
+        Dim fileName As String = pickFileToOpen("Load Fast Beam Steering Lookup Table", "CSV", fbsLutOpenPath)
+        If IsNothing(fileName) Then Exit Sub
 
         Try
             fbsLut.lutFileName = fileName
