@@ -13,6 +13,9 @@ Friend Class FormHarness
 
     ''' <summary>Texts of the message boxes shown, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>Where the message boxes stood on the screen: the middle of each.</summary>
+    Public ReadOnly MessageCenters As New List(Of Point)
+    Private ReadOnly seenBoxes As New HashSet(Of Form)
     ''' <summary>Other dialogs shown (title, then the text of their rich text box); each is closed.</summary>
     Public ReadOnly Dialogs As New List(Of String)
     ''' <summary>Buttons to press in the next message boxes; OK when empty.</summary>
@@ -98,6 +101,10 @@ Friend Class FormHarness
         End Get
     End Property
 
+    Public Shared Function Center(bounds As Rectangle) As Point
+        Return New Point(bounds.Left + bounds.Width \ 2, bounds.Top + bounds.Height \ 2)
+    End Function
+
     Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) New Control() {c}.Concat(AllControls(c)))
     End Function
@@ -106,7 +113,10 @@ Friend Class FormHarness
         For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             Dim type As Type = open.GetType()
             If type.Name = "MessageBoxForm" Then
+                ' A box is answered the second time it is seen, when it has been on screen a while
+                If seenBoxes.Add(open) Then Continue For
                 Messages.Add(CStr(type.GetField("msgbox_text", Flags).GetValue(open)))
+                MessageCenters.Add(Center(open.Bounds))
                 Dim buttons = CType(type.GetField("buttons", Flags).GetValue(open), Button())
                 Dim wanted As DialogResult = If(MessageAnswers.Count > 0, MessageAnswers.Dequeue(), DialogResult.OK)
                 buttons.First(Function(b) b IsNot Nothing AndAlso b.Text.Replace("&", "") = wanted.ToString()).PerformClick()

@@ -88,6 +88,19 @@ Public Class GuiStartTests
     End Sub
 
     <Fact>
+    Public Sub MessageBoxStandsInTheMiddleOfTheWindow()
+        FormHarness.Run(
+            Sub(h)
+                h.Form.Location = New Point(40, 30)
+                h.Click(h.Form.btnAutoDetectDevice)
+                Assert.Equal("The detected device F6522 is already selected.", Assert.Single(h.Messages))
+                Dim middle = FormHarness.Center(h.Form.Bounds)
+                Assert.InRange(h.MessageCenters(0).X, middle.X - 2, middle.X + 2)
+                Assert.InRange(h.MessageCenters(0).Y, middle.Y - 2, middle.Y + 2)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub HelpMenuShowsTheDriverInstructions()
         FormHarness.Run(
             Sub(h)
