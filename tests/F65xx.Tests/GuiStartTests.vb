@@ -49,6 +49,21 @@ Public Class GuiStartTests
     End Sub
 
     <Fact>
+    Public Sub SyncedBiasControlWritesEveryChannel()
+        FormHarness.Run(
+            Sub(h)
+                h.Form.chkAdvPaBiasSync.Checked = True
+                h.Form.nudAdvPaBiasCh1.Value = 9
+                Assert.Equal(9D, h.Form.nudAdvPaBiasCh5.Value)
+                h.Dut.SetDevice(h.Form.cbChipDeviceType.Text)
+                For channel As Byte = 1 To 8
+                    h.Dut.read_CH_BIAS(channel)
+                    Assert.Equal(CUShort(9), h.Dut.getClassVariableValue("PA_BIAS_" & channel))
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ChannelEnableBoxWritesThePowerDownBit()
         FormHarness.Run(
             Sub(h)
