@@ -106,6 +106,7 @@ Partial Public Class Form1
 
         Try
             fbsLut = New f65xx_b_FastBeamSteeringLut(defaultFbsLutPath, Me)
+            nudBasicFastBeamEditIdx_ValueChanged(nudBasicFastBeamEditIdx, e)
         Catch ex As Exception
             Using New CenteredMessageBox(Me)
 
@@ -231,19 +232,6 @@ Partial Public Class Form1
         'This will set the gui with values from the chip
         'Visibility and control event triggers that dirty DUT cause issues 
         setControlsWithClassValues()
-
-        'Set visibility of the tabs
-        tabMainForm.TabPages("tabPageBlockDiagram").Show()
-        tabMainForm.TabPages("tabPageBasicControl").Show()
-
-        tabBasicControls.TabPages("tabBasicControl").Show()
-        tabBasicControls.TabPages("tabBasicGainPhase").Show()
-        tabBasicControls.TabPages("tabBasicSensors").Show()
-        tabBasicControls.TabPages("tabPageBasicFastBeamSteering").Show()
-
-        tabAdvancedControls.TabPages("tabAdvGainPhase").Show()
-        tabAdvancedControls.TabPages("tabAdvChanControl").Show()
-        tabAdvancedControls.TabPages("tabAdvBias").Show()
 
         'Remove reg r/w tab
         If tabAdvancedControls.TabPages.Contains(Me.tabAdvRegRw) = True Then

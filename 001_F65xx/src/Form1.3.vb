@@ -98,11 +98,12 @@ Partial Public Class Form1
         End Try
 
         ' The old instance is closed first and any error is ignored, because the hardware may
-        ' already be in a failed state. The new one keeps its settings and events.
+        ' already be in a failed state. The new one keeps the chip address and the events, and
+        ' starts with readback off, so a readback failure cannot repeat the reset without end.
         Dim oldDut As F65xxB_DLL.F65xx = dut
         dut = New F65xxB_DLL.F65xx
         dut.chipAddress = oldDut.chipAddress
-        dut.READBACK_EVERY_WRITE = oldDut.READBACK_EVERY_WRITE
+        VerifyEveryWriteToolStripMenuItem.Checked = False
         AddHandler dut.RegisterWritten, AddressOf Me.dutClass_registerWritten
         AddHandler dut.RegisterRead, AddressOf Me.dutClass_registerRead
         AddHandler dut.RegisterWriteError, AddressOf Me.dutClass_registerWriteError

@@ -82,7 +82,7 @@ Partial Public Class Form1
 
                         'Read the VGA register value
                         Dim vgaKey As String = String.Format("VGA_SET_{0}", ch)
-                        vgaindex = dut.getClassVariableValue(vgaKey)
+                        vgaindex = dut.getPropertyValue(vgaKey)
 
                         'If this is the first time, we do not have the LUT value from
                         'readback - Use the register values directly
@@ -93,7 +93,7 @@ Partial Public Class Form1
                             'Lookup this entry and find its index
                             Dim expectedIndex As Integer
                             Dim drMsbKey As String = String.Format("DR_SET_MSB_{0}", ch)
-                            Dim drMsb As UShort = dut.getClassVariableValue(drMsbKey)
+                            Dim drMsb As UShort = dut.getPropertyValue(drMsbKey)
                             Dim lutEntry As f65xx_b_gainLutEntry = New f65xx_b_gainLutEntry(CUShort(vgaindex), drMsb)
                             ' If several LUT rows hold the same VGA_SET / DR_SET_MSB pair, the
                             ' slider lands on the first such index.
@@ -316,7 +316,7 @@ exitReading:
         Next
 
         'VGA LUT Check - If we are using the basic view and look up table
-        If ckhBasicEnableLookupTable.Checked Then
+        If ckhBasicEnableLookupTable.Checked AndAlso Not chkEnableAdvGainControls.Checked Then
             'Lookup this entry and find its index for each channel
             Dim expectedIndex As Integer
             For ch As Integer = 1 To 8
@@ -574,6 +574,7 @@ exitReading:
 
             Try
                 fbsLut = New f65xx_b_FastBeamSteeringLut(defaultFbsLutPath, Me)
+                nudBasicFastBeamEditIdx_ValueChanged(nudBasicFastBeamEditIdx, e)
             Catch exc As Exception
 
                 Using New CenteredMessageBox(Me)

@@ -541,6 +541,8 @@ Partial Public Class Form1
                 controlDictionaryToField("trkBasicPhaseSetCh1").Add(String.Format("PS_SET_{0}", i))
                 controlDictionaryToField("trkAdvPhaseSetCh1").Add(String.Format("PS_SET_{0}", i))
             Next
+            ' Channel 1 is sent last, so the pending slider write covers all eight phase fields.
+            control_ValueChanged(trkBasicPhaseSetCh1, e)
 
         Else
             'Remove duplicate controls from being set with 1st while syncking.
@@ -969,6 +971,7 @@ Partial Public Class Form1
 
         fbsLutOpenPath = IO.Path.GetDirectoryName(fileName)
         logBitFieldObj.AddLogEntry("Fast beam steering lookup table loaded from " & fileName)
+        nudBasicFastBeamEditIdx_ValueChanged(nudBasicFastBeamEditIdx, e)
     End Sub
 
     Private Sub ProgramFbsLutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProgramFbsLutToolStripMenuItem.Click

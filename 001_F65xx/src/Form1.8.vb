@@ -167,11 +167,6 @@ Partial Public Class Form1
 
     Private Sub chkBasicFastBeamEditEn_CheckedChanged(sender As Object, e As EventArgs) Handles chkBasicFastBeamEditEn.CheckedChanged
         Dim editing As Boolean = chkBasicFastBeamEditEn.Checked
-        ' Editing starts from the table's values of the shown index, which a newly loaded table
-        ' may have changed.
-        If editing Then
-            nudBasicFastBeamEditIdx_ValueChanged(nudBasicFastBeamEditIdx, e)
-        End If
         For channel As Integer = 1 To 8
             For Each box As TextBox In fastBeamEntryBoxes("txtBasicFastBeam", channel)
                 box.Enabled = editing

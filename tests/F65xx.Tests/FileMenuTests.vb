@@ -116,9 +116,11 @@ Public Class FileMenuTests
     End Sub
 
     <Fact>
-    Public Sub FastBeamSteeringTableIsLoaded()
+    Public Sub FastBeamSteeringTableIsLoadedAndShownInTheEditor()
         FormHarness.Run(
             Sub(h)
+                ' The editor shows index 0 of the default table from the start, and of each table loaded
+                Assert.Equal("127", h.Form.txtBasicFastBeamVgaSet3.Text)
                 Dim rows = From index In Enumerable.Range(0, 128) From channel In Enumerable.Range(1, 8)
                            Select String.Format("{0},{1},5,2,{0},0", index, channel)
                 Dim fbsFile = TempFile(".csv", String.Join(vbLf, rows))
@@ -127,6 +129,8 @@ Public Class FileMenuTests
                 Dim table = CType(h.GetField("fbsLut"), f65xx_b_FastBeamSteeringLut)
                 Assert.Equal(fbsFile, table.lutFileName)
                 Assert.Equal(New LutEntry With {.phaseValue = 5, .driverSetMsb = 2, .gainValue = 40}, table.GetLookupTableEntry(40, 3))
+                Assert.Equal("5", h.Form.txtBasicFastBeamPhSet3.Text)
+                Assert.Equal("0", h.Form.txtBasicFastBeamVgaSet3.Text)
                 Assert.Empty(h.Messages)
             End Sub)
     End Sub

@@ -141,23 +141,73 @@ Public Class GuiStartTests
     End Sub
 
     <Fact>
-    Public Sub HardwareErrorResetKeepsTheEventsAndSettings()
+    Public Sub ReadbackErrorResetsOnceWithReadbackOffAndKeepsTheEvents()
         FormHarness.Run(
             Sub(h)
                 h.Form.chkEnableRegLog.Checked = True
                 h.Form.VerifyEveryWriteToolStripMenuItem.PerformClick()
+                ' No chip answers at address 1, so every readback fails
+                h.Form.cbChipAddress.SelectedIndex = 1
                 Dim before = h.Dut
-                Assert.True(before.READBACK_EVERY_WRITE)
-                GetType(Form1).GetMethod("resetFtdiBoardSyncGui").Invoke(h.Form, Nothing)
+                h.Form.btnSetDefaults.PerformClick()
 
                 Assert.NotSame(before, h.Dut)
-                Assert.Single(h.Messages)
-                Assert.True(h.Dut.READBACK_EVERY_WRITE)
+                Assert.Single(h.Messages.Where(Function(m) m.StartsWith("Due to the previous hardware error")))
+                Assert.False(h.Dut.READBACK_EVERY_WRITE)
+                Assert.False(h.Form.VerifyEveryWriteToolStripMenuItem.Checked)
+                Assert.Equal(CByte(1), h.Dut.chipAddress)
                 Dim logged = h.Form.txtRegisterLog.TextLength
                 h.Dut.WriteRegister(h.Dut.getPropertyValue("REG_SCRATCH_ADDR"), &H1234)
                 Assert.Contains("0x1234", h.Form.txtRegisterLog.Text.Substring(logged))
-            End Sub)
+            End Sub, "BRD-READBACK")
     End Sub
+
+    <Fact>
+    Public Sub SyncPhaseWritesChannelOnesPhaseToEveryChannel()
+        FormHarness.Run(
+            Sub(h)
+                h.Form.trkBasicPhaseSetCh1.Value = 21
+                h.WaitUntil(Function() ChipValue(h, "PS_SET_1") = 21)
+                h.Form.chkBasicPhaseSync.Checked = True
+                h.WaitUntil(Function() ChipValue(h, "PS_SET_8") = 21)
+                For channel As Integer = 1 To 8
+                    Assert.Equal(21, ChipValue(h, "PS_SET_" & channel))
+                Next
+            End Sub, "BRD-PHASESYNC")
+    End Sub
+
+    <Fact>
+    Public Sub ReadAllPlacesTheGainSliderAtTheIndexOfTheChipsValues()
+        FormHarness.Run(
+            Sub(h)
+                h.Form.chkEnableBitFieldLog.Checked = True
+                Dim entry = CType(h.GetField("gainLut"), f65xx_b_gainLut).GetLookupTableEntry(70UI)
+                h.Form.OpenBoard(True)
+                h.Dut.WriteRegister(h.Dut.REG_CH_SET_1_ADDR, (CUInt(entry.DR_SET_MSB) << 8) Or (CUInt(entry.VGA_SET) << 1))
+
+                h.Click(h.Form.btnReadAllBitField)
+                Assert.Equal(70, h.Form.trkBasicVgaSetCh1.Value)
+                Assert.Matches("RD.*VGA_SET_1 +" & String.Format("0x{0:X4}", entry.VGA_SET), h.BitFieldLog)
+            End Sub, "BRD-READGAIN")
+    End Sub
+
+    <Fact>
+    Public Sub WriteAllKeepsTheAdvancedGainInAdvancedMode()
+        FormHarness.Run(
+            Sub(h)
+                h.Form.chkEnableAdvGainControls.Checked = True
+                h.Form.trkAdvVgaSetCh4.Value = 50
+                h.WaitUntil(Function() ChipValue(h, "VGA_SET_4") = 50)
+                h.Click(h.Form.btnUpdateAllBitField)
+                Assert.Equal(50, ChipValue(h, "VGA_SET_4"))
+            End Sub, "BRD-ADVGAIN")
+    End Sub
+
+    ''' <summary>A field as the chip holds it now, such as "PS_SET_2".</summary>
+    Private Shared Function ChipValue(h As FormHarness, field As String) As Integer
+        h.Form.OpenBoard(True)
+        Return CInt(h.Dut.getPropertyValue(field))
+    End Function
 
     <Fact>
     Public Sub SaveLogWritesTheLogToTheChosenFile()
