@@ -106,7 +106,6 @@ Partial Public Class Form1
 
         Try
             fbsLut = New f65xx_b_FastBeamSteeringLut(defaultFbsLutPath, Me)
-            nudBasicFastBeamEditIdx_ValueChanged(nudBasicFastBeamEditIdx, e)
         Catch ex As Exception
             Using New CenteredMessageBox(Me)
 
@@ -314,6 +313,9 @@ Partial Public Class Form1
 
         'Needs to be called to prevent start up bugs
         ckhBasicEnableLookupTable_CheckedChanged(sender, e)
+
+        ' Show the loaded fast beam steering table in the SRAM editor
+        nudBasicFastBeamEditIdx_ValueChanged(nudBasicFastBeamEditIdx, e)
 
         'Verify the degugbox shows the number of devices and the correct combo device name
         tmrDutConnection_Tick(sender, e)
