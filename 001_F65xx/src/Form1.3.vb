@@ -169,7 +169,9 @@ Partial Public Class Form1
                     If (dut.IsOpen) Then
                         If (cbChipWriteMHz.SelectedIndex > -1) Then
                             dut.WriteFrequencyMHz = Convert.ToDouble(cbChipWriteMHz.Items(cbChipWriteMHz.SelectedIndex), System.Globalization.CultureInfo.InvariantCulture)
-                            dut.ReadFrequencyMHz = Convert.ToDouble(cbChipWriteMHz.Items(cbChipReadMHz.SelectedIndex), System.Globalization.CultureInfo.InvariantCulture)
+                        End If
+                        If (cbChipReadMHz.SelectedIndex > -1) Then
+                            dut.ReadFrequencyMHz = Convert.ToDouble(cbChipReadMHz.Items(cbChipReadMHz.SelectedIndex), System.Globalization.CultureInfo.InvariantCulture)
                         End If
                     End If
 
@@ -227,6 +229,9 @@ Partial Public Class Form1
         tmrNotificationCount += 1
         If (tmrNotificationCount > 1000) Then
             btnAutoDetectDevice.BackColor = System.Drawing.Color.FromKnownColor(KnownColor.Control)
+            tmrDetectNotification.Enabled = False
+            tmrNotificationCount = 0
+            Exit Sub
         End If
 
         ' Each tick swaps colours, odd ticks orange-red and even ticks default, so the button
