@@ -528,6 +528,7 @@ Partial Public Class Form1
         SETTING_DEFAULT_VALUES = True
 
         Dim numTotalUniqueFields As Integer = controlDictionaryToField.Keys.Count
+        Try
 
         'Get Class values
         ToolStripProgressBar.Value = 0
@@ -621,7 +622,9 @@ Partial Public Class Form1
         Next
 
 
-        SETTING_DEFAULT_VALUES = False
+        Finally
+            SETTING_DEFAULT_VALUES = False
+        End Try
 
         ' Sets the bar to full regardless of how far updateProgressBar advanced it.
         ToolStripProgressBar.Value = numTotalUniqueFields

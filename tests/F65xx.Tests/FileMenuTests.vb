@@ -64,6 +64,21 @@ Public Class FileMenuTests
     End Sub
 
     <Fact>
+    Public Sub SettingsFileValueAControlCannotShowLeavesTheControlsWritingTheChip()
+        FormHarness.Run(
+            Sub(h)
+                h.FileAnswers.Enqueue(TempFile(".xml", "<BEAMFORMER_SETTINGS><PA_BIAS_3>40</PA_BIAS_3></BEAMFORMER_SETTINGS>"))
+                h.Form.OpenSettingsFileMenuItem.PerformClick()
+                Assert.Contains("exception loading the settings file", Assert.Single(h.Messages))
+
+                h.Form.nudAdvPaBiasCh3.Value = If(h.Form.nudAdvPaBiasCh3.Value = 9D, 8D, 9D)
+                h.Form.OpenBoard(True)
+                h.Dut.read_CH_BIAS(3)
+                Assert.Equal(CUShort(h.Form.nudAdvPaBiasCh3.Value), h.Dut.getClassVariableValue("PA_BIAS_3"))
+            End Sub, "BRD-SETTINGSRANGE")
+    End Sub
+
+    <Fact>
     Public Sub CustomBiasFileReachesTheBiasControlsAndTheChipAfterTheWarning()
         FormHarness.Run(
             Sub(h)
