@@ -202,7 +202,7 @@ Partial Public Class Form1
                 End If
                 If Not IsNothing(atest_en) Then
                     DUT_TYPE.GetProperty(atest_en, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).SetValue(dut, CUShort(atest_select))
-                    logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items.Item(cbChipAddress.SelectedIndex)), atest_en, FALSE_short)
+                    logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items.Item(cbChipAddress.SelectedIndex)), atest_en, CUShort(atest_select))
                 End If
                 If Not IsNothing(mux_en_x) Then
                     DUT_TYPE.GetProperty(mux_en_x, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).SetValue(dut, FALSE_short)
@@ -290,15 +290,17 @@ Partial Public Class Form1
                     logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items.Item(cbChipAddress.SelectedIndex)), osc_en, ZERO_short)
                 End If
                 ' Slope and offset must use a dot as decimal separator whatever the Windows
-                ' locale. Text that does not parse throws here, after the chip enables have
-                ' already been cleared.
-                Dim slope As Double = Double.Parse(slopeValue.Text, CultureInfo.InvariantCulture)
-                Dim offset As Double = Double.Parse(offsetValue.Text, CultureInfo.InvariantCulture)
+                ' locale. Text that does not parse leaves the converted value blank.
+                Dim slope As Double
+                Dim offset As Double
+                Dim parsed As Boolean = Double.TryParse(slopeValue.Text, NumberStyles.Float Or NumberStyles.AllowThousands, CultureInfo.InvariantCulture, slope) AndAlso Double.TryParse(offsetValue.Text, NumberStyles.Float Or NumberStyles.AllowThousands, CultureInfo.InvariantCulture, offset)
                 digValue.Text = median_value.ToString()
                 ' This scales the median linearly, for example 1000 * 0.1 + (-50) = 50.00. The
                 ' format shows two decimals and at least one integer digit.
-                Dim convertedVal As Double = Convert.ToDouble(median_value) * slope + offset
-                convertedValue.Text = String.Format("{0:###0.00}", convertedVal)
+                If parsed Then
+                    Dim convertedVal As Double = Convert.ToDouble(median_value) * slope + offset
+                    convertedValue.Text = String.Format("{0:###0.00}", convertedVal)
+                End If
             End If
         Loop While DO_ONCE = True
 
@@ -335,16 +337,15 @@ Partial Public Class Form1
 
     Private Sub syncPwdControls(ByRef checked As Boolean)
         SETTING_DEFAULT_VALUES = True
-        ' Only boxes that are currently checked are touched, so passing True changes nothing and
-        ' passing False unchecks every checked box.
-        If chkBasicPwdCh1.Checked Then chkBasicPwdCh1.Checked = checked
-        If chkBasicPwdCh2.Checked Then chkBasicPwdCh2.Checked = checked
-        If chkBasicPwdCh3.Checked Then chkBasicPwdCh3.Checked = checked
-        If chkBasicPwdCh4.Checked Then chkBasicPwdCh4.Checked = checked
-        If chkBasicPwdCh5.Checked Then chkBasicPwdCh5.Checked = checked
-        If chkBasicPwdCh6.Checked Then chkBasicPwdCh6.Checked = checked
-        If chkBasicPwdCh7.Checked Then chkBasicPwdCh7.Checked = checked
-        If chkBasicPwdCh8.Checked Then chkBasicPwdCh8.Checked = checked
+        ' Every box is set to the master state.
+        chkBasicPwdCh1.Checked = checked
+        chkBasicPwdCh2.Checked = checked
+        chkBasicPwdCh3.Checked = checked
+        chkBasicPwdCh4.Checked = checked
+        chkBasicPwdCh5.Checked = checked
+        chkBasicPwdCh6.Checked = checked
+        chkBasicPwdCh7.Checked = checked
+        chkBasicPwdCh8.Checked = checked
         SETTING_DEFAULT_VALUES = False
 
         ''''any changes to the slave controls will fire their own value changed event

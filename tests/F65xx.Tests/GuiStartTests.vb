@@ -141,6 +141,20 @@ Public Class GuiStartTests
     End Sub
 
     <Fact>
+    Public Sub PowerDetectorMeasurementWithASlopeThatIsNoNumberShowsTheCodeOnly()
+        FormHarness.Run(
+            Sub(h)
+                h.Form.chkEnableBitFieldLog.Checked = True
+                h.Form.tbBasicAdcSlopeDetCh8.Text = "x"
+                h.Click(h.Form.btnBasicAdcMeasPdetCh8)
+                h.WaitUntil(Function() h.Form.btnBasicAdcMeasPdetCh8.Enabled)
+                Assert.Equal("512", h.Form.tbBasicAdcDigValPDetCh8.Text)
+                Assert.Equal("", h.Form.tbBasicAdcValueDetCh8.Text)
+                Assert.Matches("WR.*PDET_ATEST_8 +0x0002", h.BitFieldLog)
+            End Sub, "BRD-PDET")
+    End Sub
+
+    <Fact>
     Public Sub ReadbackErrorResetsOnceWithReadbackOffAndKeepsTheEvents()
         FormHarness.Run(
             Sub(h)
