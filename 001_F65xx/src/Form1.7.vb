@@ -235,6 +235,14 @@ Partial Public Class Form1
                 Using New CenteredMessageBox(Me)
                     MessageBox.Show(ex.Message)
                 End Using
+                trkBasicVgaSetCh2.ResumeLayout(False)
+                trkBasicVgaSetCh3.ResumeLayout(False)
+                trkBasicVgaSetCh4.ResumeLayout(False)
+                trkBasicVgaSetCh5.ResumeLayout(False)
+                trkBasicVgaSetCh6.ResumeLayout(False)
+                trkBasicVgaSetCh7.ResumeLayout(False)
+                trkBasicVgaSetCh8.ResumeLayout(False)
+                Me.ResumeLayout(True)
                 CONTROL_CHANGED_VALUE = False
                 Exit Sub
             End Try
@@ -515,6 +523,21 @@ Partial Public Class Form1
                 Using New CenteredMessageBox(Me)
                     MessageBox.Show(ex.Message)
                 End Using
+                trkBasicPhaseSetCh2.ResumeLayout(False)
+                trkBasicPhaseSetCh3.ResumeLayout(False)
+                trkBasicPhaseSetCh4.ResumeLayout(False)
+                trkBasicPhaseSetCh5.ResumeLayout(False)
+                trkBasicPhaseSetCh6.ResumeLayout(False)
+                trkBasicPhaseSetCh7.ResumeLayout(False)
+                trkBasicPhaseSetCh8.ResumeLayout(False)
+                trkAdvPhaseSetCh2.ResumeLayout(False)
+                trkAdvPhaseSetCh3.ResumeLayout(False)
+                trkAdvPhaseSetCh4.ResumeLayout(False)
+                trkAdvPhaseSetCh5.ResumeLayout(False)
+                trkAdvPhaseSetCh6.ResumeLayout(False)
+                trkAdvPhaseSetCh7.ResumeLayout(False)
+                trkAdvPhaseSetCh8.ResumeLayout(False)
+                Me.ResumeLayout(True)
                 Exit Sub
             End Try
 
@@ -677,6 +700,11 @@ Partial Public Class Form1
                 Using New CenteredMessageBox(Me)
                     MessageBox.Show(ex.Message)
                 End Using
+                masterControl.ResumeLayout(False)
+                For Each childControlString In syncObject.GetChildControlNames()
+                    Me.Controls.Find(childControlString, True)(0).ResumeLayout(False)
+                Next
+                Me.ResumeLayout(True)
                 CONTROL_CHANGED_VALUE = False
                 Exit Sub
             End Try
