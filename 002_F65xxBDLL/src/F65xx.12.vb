@@ -433,11 +433,6 @@ Partial Class F65xx
         writeBuff(3) = (value And &HFF00) >> 8
         writeBuff(4) = value And &HFF
 
-        ' The clock is switched only when the write clock differs from the current one.
-        If pvt_writeClockFrequencyMHz <> pvt_clockFrequencyMHz Then
-            ClockFrequencyMHz = pvt_writeClockFrequencyMHz
-        End If
-
         Dim i As Integer = 0
         Dim wasError As Boolean = False
 
@@ -445,6 +440,12 @@ Partial Class F65xx
         ' rewriting.
         For i = 1 To 5
             wasError = False
+
+            ' The clock is switched only when the write clock differs from the current one. A
+            ' readback switches to the read clock, so this is checked before each write.
+            If pvt_writeClockFrequencyMHz <> pvt_clockFrequencyMHz Then
+                ClockFrequencyMHz = pvt_writeClockFrequencyMHz
+            End If
 
             'Write the SPI sequence
             IoInterface.WriteSpiBytes(writeBuff, writeBuff.Length, chipSelect, True, 49)
@@ -654,14 +655,15 @@ Partial Class F65xx
         ' gain 100 and chPwd 1 give 0xC9.
         writeBuff(4) = CByte((gainValue And &H7F) << 1) Or chPwd And &H1
 
-        If pvt_writeClockFrequencyMHz <> pvt_clockFrequencyMHz Then
-            ClockFrequencyMHz = pvt_writeClockFrequencyMHz
-        End If
-
         Dim wasError As Boolean = False
 
         For i = 1 To 5
             wasError = False
+
+            ' A readback switches to the read clock, so the write clock is set before each write.
+            If pvt_writeClockFrequencyMHz <> pvt_clockFrequencyMHz Then
+                ClockFrequencyMHz = pvt_writeClockFrequencyMHz
+            End If
 
             'Write the SPI sequence
             IoInterface.WriteSpiBytes(writeBuff, writeBuff.Length, chipSelect, True, 49)
@@ -690,6 +692,10 @@ Partial Class F65xx
                 Exit Sub
             End If
         Next
+
+        If (wasError = True) Then
+            Throw New Exception(String.Format("F65xxB.vb:  Readback error on LUT address 0x{0:X2} channel {1}.", lutAddress, lutChannel))
+        End If
 
 
     End Sub
