@@ -42,20 +42,20 @@ Partial Public Class F65xx
         'Gain value and channel power
         c(4) = ((lutDataEntry.gainValue And &H7F) << 1) Or (lutDataEntry.chPwd And &H1)
 
-        'Set SPI clock frequency 
-        If (pvt_writeClockFrequencyMHz <> pvt_clockFrequencyMHz) Then
-            ' The property is only set when the current frequency differs, so back-to-back writes
-            ' do not reconfigure the clock.
-            ClockFrequencyMHz = pvt_writeClockFrequencyMHz
-        End If
-
-
         ' Declared here rather than in the For header so the check after the loop can see how many
         ' passes ran.
         Dim readbackAttempts As Integer = 0
         For readbackAttempts = 1 To 5
             ' Cleared on every pass so the flag reflects only the last write's readback.
             read = False
+
+            'Set SPI clock frequency 
+            If (pvt_writeClockFrequencyMHz <> pvt_clockFrequencyMHz) Then
+                ' The property is only set when the current frequency differs, so back-to-back
+                ' writes do not reconfigure the clock. A readback switches to the read clock, so
+                ' this is checked before each write.
+                ClockFrequencyMHz = pvt_writeClockFrequencyMHz
+            End If
 
             IoInterface.WriteSpiBytes(c, c.Length, chipSelect)
 
@@ -67,8 +67,7 @@ Partial Public Class F65xx
 
             Dim lutReadback As LutEntry
 
-            ' This read uses the read clock frequency, so the clock may differ from the write
-            ' clock on later passes of this loop.
+            ' This read uses the read clock frequency.
             lutReadback = ReadLocalLut_Struct(lutAddress, lutChannel, chipAddress)
 
             ' All four fields must match the requested entry. Values are compared as given by the
