@@ -53,6 +53,7 @@ Partial Public Class Form1
         ' past it.
         ToolStripProgressBar.Maximum = countOfItems
 
+        Try
         'Loop through dictionary keys
         For Each controlKey As String In controlDictionaryToField.Keys
             'Update progress bar
@@ -183,8 +184,10 @@ Partial Public Class Form1
             Next
         Next
 
-        'Done
-        SETTING_DEFAULT_VALUES = False
+        Finally
+            'Done
+            SETTING_DEFAULT_VALUES = False
+        End Try
 
         'Done with progress bar
         ToolStripProgressBar.Value = countOfItems
