@@ -8,8 +8,8 @@ Partial Public Class F65xx
 
     ''' <summary>Create a new object.</summary>
     Sub New(
-        ByRef ioConfiguration As MilaTia.FTDI_BOARD_CONFIGURATION,
-        ByRef IoLevelShifterConfiguration As MilaTia.FTDI_BOARD_CONFIGURATION
+        ByRef ioConfiguration As IDTftdi.FTDI_BOARD_CONFIGURATION,
+        ByRef IoLevelShifterConfiguration As IDTftdi.FTDI_BOARD_CONFIGURATION
     )
         defineDeviceStructures()
         ' Both configurations are passed ByRef, so setup can change the caller's variables.
