@@ -160,8 +160,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub chkBasicGainSync_CheckedChanged(sender As Object, e As EventArgs) Handles chkBasicGainSync.CheckedChanged
-        ' This flag stays True while values move between controls. It is cleared on both exits:
-        ' the error path and the normal end.
+        ' This flag stays True while values move between controls. It is cleared at the end, after
+        ' an error too.
         CONTROL_CHANGED_VALUE = True
 
         Dim syncCheckbox As CheckBox = CType(sender, CheckBox)
@@ -235,16 +235,6 @@ Partial Public Class Form1
                 Using New CenteredMessageBox(Me)
                     MessageBox.Show(ex.Message)
                 End Using
-                trkBasicVgaSetCh2.ResumeLayout(False)
-                trkBasicVgaSetCh3.ResumeLayout(False)
-                trkBasicVgaSetCh4.ResumeLayout(False)
-                trkBasicVgaSetCh5.ResumeLayout(False)
-                trkBasicVgaSetCh6.ResumeLayout(False)
-                trkBasicVgaSetCh7.ResumeLayout(False)
-                trkBasicVgaSetCh8.ResumeLayout(False)
-                Me.ResumeLayout(True)
-                CONTROL_CHANGED_VALUE = False
-                Exit Sub
             End Try
         Else
 
@@ -700,13 +690,6 @@ Partial Public Class Form1
                 Using New CenteredMessageBox(Me)
                     MessageBox.Show(ex.Message)
                 End Using
-                masterControl.ResumeLayout(False)
-                For Each childControlString In syncObject.GetChildControlNames()
-                    Me.Controls.Find(childControlString, True)(0).ResumeLayout(False)
-                Next
-                Me.ResumeLayout(True)
-                CONTROL_CHANGED_VALUE = False
-                Exit Sub
             End Try
 
         Else
