@@ -102,6 +102,7 @@ Partial Public Class Form1
 
             End Using
             Application.Exit()
+            Exit Sub
         End Try
 
         Try
@@ -115,6 +116,7 @@ Partial Public Class Form1
                                  "The application will now exit.")
             End Using
             Application.Exit()
+            Exit Sub
         End Try
 
         ' log of write and read commands

@@ -551,6 +551,7 @@ exitReading:
                 End Using
                 'Exit the application
                 Application.Exit()
+                Exit Sub
             End Try
 
             'Default Fast Beam Mappings
@@ -587,6 +588,7 @@ exitReading:
                 End Using
                 'Exit the application
                 Application.Exit()
+                Exit Sub
             End Try
 
             Dim result As DialogResult

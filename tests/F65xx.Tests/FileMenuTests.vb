@@ -188,4 +188,22 @@ Public Class FileMenuTests
             End Sub, device:="F6521R1")
     End Sub
 
+    <Fact>
+    Public Sub DeviceWhoseDefaultGainTableIsMissingStopsAtTheError()
+        Dim table As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "F6513R2_Default_Gain_Mapping.csv")
+        File.Move(table, table & ".away")
+        Try
+            FormHarness.Run(
+                Sub(h)
+                    Dim fbsTable As Object = h.GetField("fbsLut")
+                    h.Form.cbChipDeviceType.SelectedIndex = 2
+                    Assert.StartsWith("Unable to load the default gain mapping file", Assert.Single(h.Messages))
+                    ' The handler ends there: it loads no fast beam steering table and programs nothing
+                    Assert.Same(fbsTable, h.GetField("fbsLut"))
+                End Sub)
+        Finally
+            File.Move(table & ".away", table)
+        End Try
+    End Sub
+
 End Class
