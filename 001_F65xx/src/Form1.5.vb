@@ -283,6 +283,8 @@ exitReading:
                 Dim propertyName As String
                 propertyName = controlValue
                 Dim propertyInfoReg As System.Reflection.PropertyInfo = DUT_TYPE.GetProperty(propertyName, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic)
+                ' A name with no matching property is skipped, as the read path does.
+                If IsNothing(propertyInfoReg) Then Continue For
 
                 'Set the class variable to the control's value
                 Try
