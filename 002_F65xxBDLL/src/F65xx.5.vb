@@ -404,175 +404,175 @@ Partial Public Class F65xx
     ''' field spans 0 to 2047.
     ''' </summary>
     Public Property pvt_ADC_DONE_TEMP As Byte = 0 '1 bit
-    Public Property pvt_DATA_TEMP As Byte = 0 '11 bit
+    Public Property pvt_DATA_TEMP As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_PDET_DATA_1"
     'PDET1 Data
     Public Property pvt_RSV_PDET_1 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_PDET_1 As Byte = 0 '1 bit
-    Public Property pvt_DATA_PDET_1 As Byte = 0 '11 bit
+    Public Property pvt_DATA_PDET_1 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_1"
     'TMUX1 Data
     Public Property pvt_RSV_TMUX_1 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_1 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_1 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_1 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_PDET_DATA_2"
     'PDET2 Data
     Public Property pvt_RSV_PDET_2 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_PDET_2 As Byte = 0 '1 bit
-    Public Property pvt_DATA_PDET_2 As Byte = 0 '11 bit
+    Public Property pvt_DATA_PDET_2 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_2"
     'TMUX2 Data
     Public Property pvt_RSV_TMUX_2 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_2 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_2 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_2 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_PDET_DATA_3"
     'PDET3 Data
     Public Property pvt_RSV_PDET_3 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_PDET_3 As Byte = 0 '1 bit
-    Public Property pvt_DATA_PDET_3 As Byte = 0 '11 bit
+    Public Property pvt_DATA_PDET_3 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_3"
     'TMUX3 Data
     Public Property pvt_RSV_TMUX_3 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_3 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_3 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_3 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_PDET_DATA_4"
     'PDET4 Data
     Public Property pvt_RSV_PDET_4 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_PDET_4 As Byte = 0 '1 bit
-    Public Property pvt_DATA_PDET_4 As Byte = 0 '11 bit
+    Public Property pvt_DATA_PDET_4 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_4"
     'TMUX4 Data
     Public Property pvt_RSV_TMUX_4 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_4 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_4 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_4 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_PDET_DATA_5"
     'PDET5 Data
     Public Property pvt_RSV_PDET_5 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_PDET_5 As Byte = 0 '1 bit
-    Public Property pvt_DATA_PDET_5 As Byte = 0 '11 bit
+    Public Property pvt_DATA_PDET_5 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_5"
     'TMUX5 Data
     Public Property pvt_RSV_TMUX_5 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_5 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_5 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_5 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_PDET_DATA_6"
     'PDET6 Data
     Public Property pvt_RSV_PDET_6 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_PDET_6 As Byte = 0 '1 bit
-    Public Property pvt_DATA_PDET_6 As Byte = 0 '11 bit
+    Public Property pvt_DATA_PDET_6 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_6"
     'TMUX6 Data
     Public Property pvt_RSV_TMUX_6 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_6 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_6 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_6 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_PDET_DATA_7"
     'PDET7 Data
     Public Property pvt_RSV_PDET_7 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_PDET_7 As Byte = 0 '1 bit
-    Public Property pvt_DATA_PDET_7 As Byte = 0 '11 bit
+    Public Property pvt_DATA_PDET_7 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_7"
     'TMUX7 Data
     Public Property pvt_RSV_TMUX_7 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_7 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_7 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_7 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_PDET_DATA_8"
     'PDET8 Data
     Public Property pvt_RSV_PDET_8 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_PDET_8 As Byte = 0 '1 bit
-    Public Property pvt_DATA_PDET_8 As Byte = 0 '11 bit
+    Public Property pvt_DATA_PDET_8 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_8"
     'TMUX8 Data
     Public Property pvt_RSV_TMUX_8 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_8 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_8 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_8 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_9"
     'TMUX9 Data
     Public Property pvt_RSV_TMUX_9 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_9 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_9 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_9 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_10"
     'TMUX10 Data
     Public Property pvt_RSV_TMUX_10 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_10 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_10 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_10 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_11"
     'TMUX11 Data
     Public Property pvt_RSV_TMUX_11 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_11 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_11 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_11 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_12"
     'TMUX12 Data
     Public Property pvt_RSV_TMUX_12 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_12 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_12 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_12 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_13"
     'TMUX13 Data
     Public Property pvt_RSV_TMUX_13 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_13 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_13 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_13 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_14"
     'TMUX14 Data
     Public Property pvt_RSV_TMUX_14 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_14 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_14 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_14 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_15"
     'TMUX15 Data
     Public Property pvt_RSV_TMUX_15 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_15 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_15 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_15 As UShort = 0 '11 bit
 #End Region
 
 #Region "REG_TMUX_DATA_16"
     'TMUX16 Data
     Public Property pvt_RSV_TMUX_16 As Byte = 0 '4 bit
     Public Property pvt_ADC_DONE_TMUX_16 As Byte = 0 '1 bit
-    Public Property pvt_DATA_TMUX_16 As Byte = 0 '11 bit
+    Public Property pvt_DATA_TMUX_16 As UShort = 0 '11 bit
 #End Region
 
 
