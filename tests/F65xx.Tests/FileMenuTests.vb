@@ -198,7 +198,7 @@ Public Class FileMenuTests
                     Dim fbsTable As Object = h.GetField("fbsLut")
                     h.Form.cbChipDeviceType.SelectedIndex = 2
                     Assert.StartsWith("Unable to load the default gain mapping file", Assert.Single(h.Messages))
-                    ' The handler ends there: it loads no fast beam steering table and programs nothing
+                    ' The handler ends there, before it loads the device's fast beam steering table
                     Assert.Same(fbsTable, h.GetField("fbsLut"))
                 End Sub)
         Finally
